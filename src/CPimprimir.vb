@@ -8,6 +8,16 @@ Public Class CPimprimir
         AddHandler Me.Load, AddressOf Imprimir_Load
     End Sub
 
+    Private Sub Imprimir_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        PageSetupDialog1.Document = Imp_area_pd
+        ' Quitar antes de añadir deja un solo manejador aunque el diálogo se abra varias veces.
+        RemoveHandler Imp_area.Paint, AddressOf CPmain.Imp_area_Paint
+        AddHandler Imp_area.Paint, AddressOf CPmain.Imp_area_Paint
+        RemoveHandler Imp_area_pd.PrintPage, AddressOf CPmain.Imp_area_print
+        AddHandler Imp_area_pd.PrintPage, AddressOf CPmain.Imp_area_print
+        If iniciado = 0 Then imp_b02_Click(sender, e)
+        iniciado = 1
+    End Sub
     Private Sub Imprimir_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         iniciado = 0
     End Sub

@@ -160,7 +160,7 @@ Partial Public Class CPmain
     End Sub
 
 
-    Private Sub AcercaDeCalcútilesDalritecToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeCalcútilesDalritecToolStripMenuItem.Click
+    Private Sub AcercaDeCalcútilesDalritecToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeCalcútilesPinoToolStripMenuItem.Click
         My.Forms.CPabout.ShowDialog()
     End Sub
 

@@ -14,6 +14,14 @@ Partial Public Class CPmain
     '
     Dim totpx
     Dim totph
+    Dim totfsol
+    Dim totft
+    Dim totfb
+    Dim totpp
+    Dim totpb
+    Dim totcc
+    Dim formw
+    Dim formh
     '
     ' TOTALES
 

@@ -1,0 +1,73 @@
+Imports System.Collections.Concurrent
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test on one STA thread, since the program's default form instances belong to the
+''' thread that creates them, and opens the main form as the program does, in an empty folder.
+''' </summary>
+Public Module Ui
+    Private ReadOnly cola As New BlockingCollection(Of Action)
+    Private hilo As Thread
+
+    Public Sub Run(ByVal accion As Action)
+        If hilo Is Nothing Then
+            hilo = New Thread(Sub()
+                                  For Each a In cola.GetConsumingEnumerable()
+                                      a()
+                                  Next
+                              End Sub)
+            hilo.IsBackground = True
+            hilo.SetApartmentState(ApartmentState.STA)
+            hilo.Start()
+        End If
+        Dim fallo As Exception = Nothing
+        Dim hecho As New ManualResetEventSlim()
+        cola.Add(Sub()
+                     Try
+                         accion()
+                     Catch ex As Exception
+                         fallo = ex
+                     End Try
+                     hecho.Set()
+                 End Sub)
+        hecho.Wait()
+        If fallo IsNot Nothing Then Throw New Exception(fallo.ToString(), fallo)
+    End Sub
+
+    Public Function NuevaCarpeta() As String
+        Dim d = Path.Combine(Path.GetTempPath(), "calctiles-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ''' <summary>Opens My.Forms.CPmain in the folder given (a new empty one by default).</summary>
+    Public Function Abrir(Optional ByVal carpeta As String = Nothing) As CPmain
+        If carpeta Is Nothing Then carpeta = NuevaCarpeta()
+        Environment.CurrentDirectory = carpeta
+        CerrarAcercaDe()
+        Dim f = Calcútiles.My.MyProject.Forms.CPmain
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Closes the about dialog each time it is shown, as a user pressing Aceptar.</summary>
+    Public Sub CerrarAcercaDe()
+        Dim about = Calcútiles.My.MyProject.Forms.CPabout
+        RemoveHandler about.VisibleChanged, AddressOf AlMostrar
+        AddHandler about.VisibleChanged, AddressOf AlMostrar
+    End Sub
+
+    Private Sub AlMostrar(ByVal sender As Object, ByVal e As EventArgs)
+        Dim about = CType(sender, Form)
+        If about.Visible Then about.BeginInvoke(New Action(Sub() CType(about, CPabout).Aceptar.PerformClick()))
+    End Sub
+
+    Public Sub Cerrar(ByVal f As Form)
+        f.Close()
+        Application.DoEvents()
+    End Sub
+End Module
