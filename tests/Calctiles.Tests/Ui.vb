@@ -66,6 +66,11 @@ Public Module Ui
         If about.Visible Then about.BeginInvoke(New Action(Sub() CType(about, CPabout).Aceptar.PerformClick()))
     End Sub
 
+    ''' <summary>The number a result label shows, whichever decimal separator the culture uses.</summary>
+    Public Function Num(ByVal texto As String) As Double
+        Return Double.Parse(texto.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     Public Sub Cerrar(ByVal f As Form)
         f.Close()
         Application.DoEvents()
