@@ -71,6 +71,23 @@ Public Module Ui
         Return Double.Parse(texto.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
     End Function
 
+    ''' <summary>Runs accion once the dialog is shown next, then closes it.</summary>
+    Public Sub AlAbrir(ByVal dialogo As Form, ByVal accion As Action)
+        Dim alMostrar As EventHandler = Nothing
+        alMostrar = Sub(s, e)
+                        If Not dialogo.Visible Then Return
+                        RemoveHandler dialogo.VisibleChanged, alMostrar
+                        dialogo.BeginInvoke(New Action(Sub()
+                                                           Try
+                                                               accion()
+                                                           Finally
+                                                               dialogo.Close()
+                                                           End Try
+                                                       End Sub))
+                    End Sub
+        AddHandler dialogo.VisibleChanged, alMostrar
+    End Sub
+
     Public Sub Cerrar(ByVal f As Form)
         f.Close()
         Application.DoEvents()
