@@ -61,8 +61,11 @@ Public Module Ui
         AddHandler about.VisibleChanged, AddressOf AlMostrar
     End Sub
 
+    Public VecesAcercaDe As Integer
+
     Private Sub AlMostrar(ByVal sender As Object, ByVal e As EventArgs)
         Dim about = CType(sender, Form)
+        If about.Visible Then VecesAcercaDe += 1
         If about.Visible Then about.BeginInvoke(New Action(Sub() CType(about, CPabout).Aceptar.PerformClick()))
     End Sub
 
