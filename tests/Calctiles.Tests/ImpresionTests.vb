@@ -21,7 +21,7 @@ Public Class ImpresionTests
 
     <Fact>
     Public Sub ImprimirDejaUnaPaginaEnLaImpresora()
-        Dim salida = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim salida = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim antes = If(Directory.Exists(salida), Directory.GetFiles(salida, "*.pdf"), New String() {})
         Ui.Run(Sub()
                    Dim f = Ui.Abrir()
