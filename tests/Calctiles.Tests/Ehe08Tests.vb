@@ -10,20 +10,15 @@ Public Class Ehe08Tests
     <InlineData(2, True, 1.4, 2.298053)>
     <InlineData(3, True, 1.5, 1.299026)>
     Public Sub LaPosicionYLaFormaDelPilarFijanBetaYElPerimetroCritico(ByVal posicion As Integer, ByVal circular As Boolean, ByVal beta As Double, ByVal u1 As Double)
-        Ui.Run(Sub()
-                   Dim f = Ui.Abrir()
-                   Try
-                       f.pc05.SelectedIndex = posicion
-                       f.ph01.Checked = circular
-                       Assert.Equal(beta, Ui.Num(f.pr10.Text), 6)
-                       Assert.Equal(u1, Ui.Num(f.pr13.Text), 5)
-                       Assert.Equal(Not circular, f.px06.Enabled)
-                       Assert.Equal(beta * 700 / (u1 * 0.243 * 1000), Ui.Num(f.pr35.Text), 4)
-                       Assert.Equal(Math.Max(Ui.Num(f.pr36.Text), Ui.Num(f.pr37.Text)) / Ui.Num(f.pr35.Text), Ui.Num(f.pr38.Text), 4)
-                   Finally
-                       Ui.Cerrar(f)
-                   End Try
-               End Sub)
+        Ui.ConFormulario(Sub(f)
+                             f.pc05.SelectedIndex = posicion
+                             f.ph01.Checked = circular
+                             Assert.Equal(beta, Ui.Num(f.pr10.Text), 6)
+                             Assert.Equal(u1, Ui.Num(f.pr13.Text), 5)
+                             Assert.Equal(Not circular, f.px06.Enabled)
+                             Assert.Equal(beta * 700 / (u1 * 0.243 * 1000), Ui.Num(f.pr35.Text), 4)
+                             Assert.Equal(Math.Max(Ui.Num(f.pr36.Text), Ui.Num(f.pr37.Text)) / Ui.Num(f.pr35.Text), Ui.Num(f.pr38.Text), 4)
+                         End Sub)
     End Sub
 
     ' pr38 = 0,926 * 700 / Fsd: 690 kN gives 0,9396 (digits 93, blanked), 661 kN gives 0,9808 (98).
@@ -31,20 +26,15 @@ Public Class Ehe08Tests
     <InlineData("690", True)>
     <InlineData("661", False)>
     Public Sub SinLicenciaSeOcultaLaBandaDeResultadosYSuDibujo(ByVal fsd As String, ByVal oculto As Boolean)
-        Ui.Run(Sub()
-                   Dim f = Ui.Abrir()
-                   Try
-                       f.px08.Text = fsd
-                       Assert.Equal(oculto, f.pr39.Text = "No disponible")
-                       Assert.Equal(oculto, f.pr38.Text = "")
-                       Assert.Equal(oculto, f.pr46.Text = "No disponible")
-                       Dim bm As New Bitmap(f.pp00.Width, f.pp00.Height)
-                       f.pp00.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
-                       Assert.Equal(Not oculto, Colores(bm).Contains(Color.Cyan.ToArgb()))
-                   Finally
-                       Ui.Cerrar(f)
-                   End Try
-               End Sub)
+        Ui.ConFormulario(Sub(f)
+                             f.px08.Text = fsd
+                             Assert.Equal(oculto, f.pr39.Text = "No disponible")
+                             Assert.Equal(oculto, f.pr38.Text = "")
+                             Assert.Equal(oculto, f.pr46.Text = "No disponible")
+                             Dim bm As New Bitmap(f.pp00.Width, f.pp00.Height)
+                             f.pp00.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
+                             Assert.Equal(Not oculto, Colores(bm).Contains(Color.Cyan.ToArgb()))
+                         End Sub)
     End Sub
 
     Private Function Colores(ByVal bm As Bitmap) As HashSet(Of Integer)

@@ -8,22 +8,17 @@ Public Class Ehe98Tests
     <InlineData(3, False, 1.5, 1.063407, 1.739856, 0.6)>
     <InlineData(1, True, 1.15, 4.253628, 7.648, 1.2)>
     Public Sub LaPosicionYLasEsquinasFijanBetaYLosPerimetros(ByVal posicion As Integer, ByVal esquinas As Boolean, ByVal beta As Double, ByVal u1 As Double, ByVal unef As Double, ByVal u0 As Double)
-        Ui.Run(Sub()
-                   Dim f = Ui.Abrir()
-                   Try
-                       f.f_t00.SelectedTab = f.Punz98
-                       f.p_cb4.SelectedIndex = posicion
-                       f.CheckBox1.Checked = esquinas
-                       Assert.Equal(beta, Ui.Num(f.Label35.Text), 6)
-                       Assert.Equal(u1, Ui.Num(f.Label53.Text), 5)
-                       Assert.Equal(unef, Ui.Num(f.Label160.Text), 5)
-                       Assert.Equal(u0, Ui.Num(f.Label177.Text), 6)
-                       Assert.Equal(beta * 700 / (1000 * u1 * 0.243), Ui.Num(f.Label80.Text), 4)
-                       Assert.Equal(Ui.Num(f.Label84.Text) / Ui.Num(f.Label80.Text) < 1, f.Label86.Text = "NECESITA armadura")
-                   Finally
-                       Ui.Cerrar(f)
-                   End Try
-               End Sub)
+        Ui.ConFormulario(Sub(f)
+                             f.f_t00.SelectedTab = f.Punz98
+                             f.p_cb4.SelectedIndex = posicion
+                             f.CheckBox1.Checked = esquinas
+                             Assert.Equal(beta, Ui.Num(f.Label35.Text), 6)
+                             Assert.Equal(u1, Ui.Num(f.Label53.Text), 5)
+                             Assert.Equal(unef, Ui.Num(f.Label160.Text), 5)
+                             Assert.Equal(u0, Ui.Num(f.Label177.Text), 6)
+                             Assert.Equal(beta * 700 / (1000 * u1 * 0.243), Ui.Num(f.Label80.Text), 4)
+                             Assert.Equal(Ui.Num(f.Label84.Text) / Ui.Num(f.Label80.Text) < 1, f.Label86.Text = "NECESITA armadura")
+                         End Sub)
     End Sub
 
 End Class

@@ -4,35 +4,25 @@ Public Class ImpresionTests
 
     <Fact>
     Public Sub LaVistaPreviaDibujaElCalculoDeLaSolapaAbierta()
-        Ui.Run(Sub()
-                   Dim f = Ui.Abrir()
-                   Try
-                       Dim ehe08 = Vista(f)
-                       f.f_t00.SelectedTab = f.Punz98
-                       Dim ehe98 = Vista(f)
-                       Assert.True(Tinta(ehe08) > 1000)
-                       Assert.True(Tinta(ehe98) > 1000)
-                       Assert.NotEqual(Huella(ehe08), Huella(ehe98))
-                   Finally
-                       Ui.Cerrar(f)
-                   End Try
-               End Sub)
+        Ui.ConFormulario(Sub(f)
+                             Dim ehe08 = Vista(f)
+                             f.f_t00.SelectedTab = f.Punz98
+                             Dim ehe98 = Vista(f)
+                             Assert.True(Tinta(ehe08) > 1000)
+                             Assert.True(Tinta(ehe98) > 1000)
+                             Assert.NotEqual(Huella(ehe08), Huella(ehe98))
+                         End Sub)
     End Sub
 
     <Fact>
     Public Sub ImprimirDejaUnaPaginaEnLaImpresora()
         Dim salida = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim antes = If(Directory.Exists(salida), Directory.GetFiles(salida, "*.pdf"), New String() {})
-        Ui.Run(Sub()
-                   Dim f = Ui.Abrir()
-                   Try
-                       Dim imp = Calcútiles.My.MyProject.Forms.CPimprimir
-                       Ui.AlAbrir(imp, Sub() imp.imp_b01.PerformClick())
-                       f.fb02.PerformClick()
-                   Finally
-                       Ui.Cerrar(f)
-                   End Try
-               End Sub)
+        Ui.ConFormulario(Sub(f)
+                             Dim imp = Calcútiles.My.MyProject.Forms.CPimprimir
+                             Ui.AlAbrir(imp, Sub() imp.imp_b01.PerformClick())
+                             f.fb02.PerformClick()
+                         End Sub)
         Dim nuevo As String = Nothing
         For i = 1 To 60
             If Directory.Exists(salida) Then nuevo = Directory.GetFiles(salida, "*.pdf").Except(antes).FirstOrDefault()

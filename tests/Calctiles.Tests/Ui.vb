@@ -54,6 +54,18 @@ Public Module Ui
         Return f
     End Function
 
+    ''' <summary>Runs prueba on a main form opened by Abrir, and closes the form after it.</summary>
+    Public Sub ConFormulario(ByVal prueba As Action(Of CPmain))
+        Run(Sub()
+                Dim f = Abrir()
+                Try
+                    prueba(f)
+                Finally
+                    Cerrar(f)
+                End Try
+            End Sub)
+    End Sub
+
     ''' <summary>Closes the about dialog each time it is shown, as a user pressing Aceptar.</summary>
     Public Sub CerrarAcercaDe()
         Dim about = Calcútiles.My.MyProject.Forms.CPabout
