@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class GuardadoTests
 
     ' The project and element combos of each punching tab, and some of its inputs.

@@ -1,7 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.IO
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -12,8 +8,20 @@ Public Module Ui
     Private ReadOnly cola As New BlockingCollection(Of Action)
     Private hilo As Thread
 
+    <DllImport("libX11.so.6")> Private Function XOpenDisplay(ByVal nombre As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Private Function XCloseDisplay(ByVal pantalla As IntPtr) As Integer
+    End Function
+
     Public Sub Run(ByVal accion As Action)
         If hilo Is Nothing Then
+            ' A new Xvfb was seen to fail the first client now and then, which leaves Windows Forms
+            ' without a display for the whole run; a first connection, retried, goes before it.
+            For i = 1 To 50
+                Dim pantalla = XOpenDisplay(IntPtr.Zero)
+                If pantalla <> IntPtr.Zero Then XCloseDisplay(pantalla) : Exit For
+                Thread.Sleep(200)
+            Next
             hilo = New Thread(Sub()
                                   For Each a In cola.GetConsumingEnumerable()
                                       a()
@@ -103,8 +111,14 @@ Public Module Ui
         AddHandler dialogo.VisibleChanged, alMostrar
     End Sub
 
+    ''' <summary>
+    ''' Closes the form, and finalizes what it left (the program's Load keeps graphics it never
+    ''' disposes) here, on this thread, rather than at the test process's exit, where it hung once.
+    ''' </summary>
     Public Sub Cerrar(ByVal f As Form)
         f.Close()
         Application.DoEvents()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Module
