@@ -85,8 +85,9 @@ Public Module Ui
 
     Private Sub AlMostrar(ByVal sender As Object, ByVal e As EventArgs)
         Dim about = CType(sender, Form)
-        If about.Visible Then VecesAcercaDe += 1
-        If about.Visible Then about.BeginInvoke(New Action(Sub() CType(about, CPabout).Aceptar.PerformClick()))
+        If Not about.Visible Then Return
+        VecesAcercaDe += 1
+        about.BeginInvoke(New Action(Sub() CType(about, CPabout).Aceptar.PerformClick()))
     End Sub
 
     ''' <summary>The number a result label shows, whichever decimal separator the culture uses.</summary>
