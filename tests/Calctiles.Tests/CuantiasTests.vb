@@ -41,21 +41,21 @@ Public Class CuantiasTests
         Ui.ConFormulario(Sub(f)
                              f.f_t00.SelectedTab = f.Cuantías
                              f.TextBox38.Text = "1"
-                             Dim pasos = New Tuple(Of Control, String, Label)() {
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox30, "2", f.Label251), Tuple.Create(Of Control, String, Label)(f.ComboBox7, "20", f.Label251), Tuple.Create(Of Control, String, Label)(f.TextBox18, "10", f.Label251),
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox31, "2", f.Label249), Tuple.Create(Of Control, String, Label)(f.ComboBox8, "20", f.Label249), Tuple.Create(Of Control, String, Label)(f.TextBox19, "10", f.Label249),
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox26, "2", f.Label247), Tuple.Create(Of Control, String, Label)(f.ComboBox9, "20", f.Label247),
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox27, "2", f.Label245), Tuple.Create(Of Control, String, Label)(f.ComboBox10, "20", f.Label245),
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox28, "2", f.Label243), Tuple.Create(Of Control, String, Label)(f.ComboBox13, "20", f.Label243),
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox29, "2", f.Label241), Tuple.Create(Of Control, String, Label)(f.ComboBox14, "20", f.Label241),
-                                 Tuple.Create(Of Control, String, Label)(f.ComboBox15, "20", f.Label284), Tuple.Create(Of Control, String, Label)(f.TextBox32, "10", f.Label284),
-                                 Tuple.Create(Of Control, String, Label)(f.ComboBox16, "20", f.Label282), Tuple.Create(Of Control, String, Label)(f.TextBox33, "10", f.Label282),
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox34, "2", f.Label280), Tuple.Create(Of Control, String, Label)(f.ComboBox17, "20", f.Label280),
-                                 Tuple.Create(Of Control, String, Label)(f.TextBox17, "2", f.Label354)}
+                             Dim pasos As (entrada As Control, valor As String, salida As Label)() = {
+                                 (f.TextBox30, "2", f.Label251), (f.ComboBox7, "20", f.Label251), (f.TextBox18, "10", f.Label251),
+                                 (f.TextBox31, "2", f.Label249), (f.ComboBox8, "20", f.Label249), (f.TextBox19, "10", f.Label249),
+                                 (f.TextBox26, "2", f.Label247), (f.ComboBox9, "20", f.Label247),
+                                 (f.TextBox27, "2", f.Label245), (f.ComboBox10, "20", f.Label245),
+                                 (f.TextBox28, "2", f.Label243), (f.ComboBox13, "20", f.Label243),
+                                 (f.TextBox29, "2", f.Label241), (f.ComboBox14, "20", f.Label241),
+                                 (f.ComboBox15, "20", f.Label284), (f.TextBox32, "10", f.Label284),
+                                 (f.ComboBox16, "20", f.Label282), (f.TextBox33, "10", f.Label282),
+                                 (f.TextBox34, "2", f.Label280), (f.ComboBox17, "20", f.Label280),
+                                 (f.TextBox17, "2", f.Label354)}
                              For Each p In pasos
-                                 Dim antes = p.Item3.Text
-                                 p.Item1.Text = p.Item2
-                                 Assert.True(antes <> p.Item3.Text, p.Item1.Name & " no recalcula " & p.Item3.Name)
+                                 Dim antes = p.salida.Text
+                                 p.entrada.Text = p.valor
+                                 Assert.True(antes <> p.salida.Text, p.entrada.Name & " no recalcula " & p.salida.Name)
                              Next
                              Assert.Equal(0.3 - 0.002 - 0.012, Ui.Num(f.Label354.Text), 6)
                          End Sub)
