@@ -190,8 +190,6 @@ Partial Public Class CPmain
                             pr31.Text = " u0 = (π * b / 2) + 3 * d - b ="
                             pr32.Text = (((pi * nval(px05.Text)) / 2) + (3 * nval(pr09.Text))) - nval(px05.Text)
                         End If
-                        pr31.Text = "u0 = (π * b / 2) - b + 3 * d ="
-                        pr32.Text = ((pi * nval(px05.Text)) / 2) - nval(px05.Text) + (3 * nval(pr09.Text))
                     Else
                         pr31.Text = "              u0 = (π * b / 2) + b ="
                         pr32.Text = ((pi * nval(px05.Text)) / 2) + nval(px05.Text)
@@ -245,7 +243,7 @@ Partial Public Class CPmain
                     pr13.Text = pi * (nval(pr09.Text) + (nval(px05.Text) / 4)) + nval(px05.Text)
                     pr14.Text = (2 * nval(pr09.Text)) + nval(px05.Text)
                     pr15.Text = (2 * nval(pr09.Text)) + nval(px05.Text)
-                    pr24.Text = (2 * nval(px05.Text)) + ((2 * nval(pr21.Text)) * ruef_1)
+                    pr24.Text = (2 * nval(px05.Text)) + (nval(pr21.Text) * ruef_1)
                     pr22.Text = ruef_2 + "                 unef = 2b + l * " + rw_t + " ="
                     pr25.Text = (nval(pr21.Text) + nval(px05.Text))
                     pr26.Text = (nval(pr21.Text) + nval(px05.Text))

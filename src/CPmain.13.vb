@@ -284,6 +284,7 @@ Partial Public Class CPmain
 			End If
 			r.DrawLine(lp2, xa, ya, xb, yb)
 		Next h
+		lp2.Dispose()
 		
 		' Restoring the origin keeps the next paint from scaling the already scaled values by fesc
 		' again.
@@ -293,11 +294,15 @@ Partial Public Class CPmain
 		'Mensaje de imagen no disponible en la versión sin reigstrar
 		If pr38.Text = "" Then
 			r.Clear(Color.White)
-			e.Graphics.DrawString(vbLf & vbLf & vbLf & "    Imagen no disponible en esta versión." & vbLf & "En la versión gratuita no están disponibles" & vbLf & "              el 5% de los resultados.", New Font(pl(5).Font.Name, ppl(5, 4) * fesc * 1.6, pl(5).Font.Style), Brushes.Black, 0, 0)
+			Using letra As New Font(pl(5).Font.Name, ppl(5, 4) * fesc * 1.6, pl(5).Font.Style)
+				e.Graphics.DrawString(vbLf & vbLf & vbLf & "    Imagen no disponible en esta versión." & vbLf & "En la versión gratuita no están disponibles" & vbLf & "              el 5% de los resultados.", letra, Brushes.Black, 0, 0)
+			End Using
 		End If
 		
 		' f_noreg is printed at the top left on every paint, whether pr38 is filled or not.
-		e.Graphics.DrawString(f_noreg, New Font(pl(5).Font.Name, ppl(5, 4) * fesc * 1.6, pl(5).Font.Style), Brushes.Black, 0, 0)
+		Using letra As New Font(pl(5).Font.Name, ppl(5, 4) * fesc * 1.6, pl(5).Font.Style)
+			e.Graphics.DrawString(f_noreg, letra, Brushes.Black, 0, 0)
+		End Using
 	End Sub
 	
 	'------------------------------------------------------------------

@@ -34,8 +34,8 @@ Partial Public Class CPmain
         barras = nval(P_tb05.Text)
         If barras > 100 Then
             barras = 100
-            If barras < 0 Then barras = 0
         End If
+        If barras < 0 Then barras = 0
 
 
         '/********************************************************************/
@@ -81,8 +81,8 @@ Partial Public Class CPmain
         plantamax = nval(TextBox6.Text)
         If plantamax > 100 Then
             plantamax = 100
-            If plantamax < 0 Then plantamax = 0
         End If
+        If plantamax < 0 Then plantamax = 0
 
         vdpar0 = nval(TextBox7.Text)
 

@@ -175,11 +175,14 @@ Partial Public Class CPmain
             If esq = 1 Then yc = oy + (h + (p + s * i) / 100) * esc : hc = oy - ((p + s * i) * esc) / 100
             g.DrawLine(p1, xc, yc, wc, hc)
         Next
+        p1.Dispose()
         '____________________________________________FIN______________________________________________________
 
         'INDICA/REGISTRA EL No.: "1, 2,.." DEL ÚLTIMO DIBUJO DEL BASTIDOR REALIZADO
         'indica que se ha dibujado el cimiento..
-        e.Graphics.DrawString(f_noreg, New Font(pl(5).Font.Name, ppl(5, 4) * fesc * 1.6, pl(5).Font.Style), Brushes.Black, 0, 0)
+        Using letra As New Font(pl(5).Font.Name, ppl(5, 4) * fesc * 1.6, pl(5).Font.Style)
+            e.Graphics.DrawString(f_noreg, letra, Brushes.Black, 0, 0)
+        End Using
     End Sub
 
 End Class

@@ -19,9 +19,9 @@ Partial Public Class CPmain
 
         ' AddHandler attaches each Paint handler once per call, so running this code again would
         ' attach them a second time.
-        gr = pp00.CreateGraphics : AddHandler pp00.Paint, AddressOf pp00_Paint
-        gr = P2_Dib.CreateGraphics : AddHandler P2_Dib.Paint, AddressOf P2_Dib_Paint
-        gr = Dom_dib.CreateGraphics : AddHandler Dom_dib.Paint, AddressOf Dom_Dib_Paint
+        gr = pp00.CreateGraphics : gr.Dispose() : AddHandler pp00.Paint, AddressOf pp00_Paint
+        gr = P2_Dib.CreateGraphics : gr.Dispose() : AddHandler P2_Dib.Paint, AddressOf P2_Dib_Paint
+        gr = Dom_dib.CreateGraphics : gr.Dispose() : AddHandler Dom_dib.Paint, AddressOf Dom_Dib_Paint
 
         Dim i, j, k, x, y As Object
 

@@ -247,26 +247,25 @@ Partial Public Class CPmain
 
         If My.Computer.FileSystem.FileExists(a_nombre) = False Then
             a_inicia()
-        Else
-            o = a_tam
-            a_tam = a_tam + a_reg(0)
-            ' The array grows by exactly one record. Writing starts at index a_tam, the first byte
-            ' after the existing data.
-            ReDim Preserve a_todo(0 To a_tam - 1)
-
-            ' The length is split into high and low bytes. For 302 bytes that gives 1 and 46
-            ' (1*256 + 46). A length above 65535 does not fit in the high byte.
-            a_todo(o) = Int(a_reg(0) / (2 ^ 8))
-            o = o + 1
-            a_todo(o) = a_reg(0) - Int(a_reg(0) / (2 ^ 8)) * (2 ^ 8)
-            o = o + 1
-            For n = 1 To Len(a_reg2)
-                ' Each character is stored as a single byte taken from Asc.
-                a_todo(o) = Asc(Mid(a_reg2, n, 1))
-                o = o + 1
-            Next
-            My.Computer.FileSystem.WriteAllBytes(a_nombre, a_todo, False)
         End If
+        o = a_tam
+        a_tam = a_tam + a_reg(0)
+        ' The array grows by exactly one record. Writing starts at index a_tam, the first byte
+        ' after the existing data.
+        ReDim Preserve a_todo(0 To a_tam - 1)
+
+        ' The length is split into high and low bytes. For 302 bytes that gives 1 and 46
+        ' (1*256 + 46). A length above 65535 does not fit in the high byte.
+        a_todo(o) = Int(a_reg(0) / (2 ^ 8))
+        o = o + 1
+        a_todo(o) = a_reg(0) - Int(a_reg(0) / (2 ^ 8)) * (2 ^ 8)
+        o = o + 1
+        For n = 1 To Len(a_reg2)
+            ' Each character is stored as a single byte taken from Asc.
+            a_todo(o) = Asc(Mid(a_reg2, n, 1))
+            o = o + 1
+        Next
+        My.Computer.FileSystem.WriteAllBytes(a_nombre, a_todo, False)
 
         '----------------------------------------    ACTUALIZA LAS TABLAS
         a_textos(0, 0) = a_textos(0, 0) + 1

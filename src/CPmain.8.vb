@@ -41,6 +41,7 @@ Partial Public Class CPmain
             impx = pp00.Width * ie
             impy = pp00.Height * ie
             e.Graphics.DrawImage(bm, impab, impal, impx, impy) '''e.g.imprimir/dibujar imagen }
+            bm.Dispose()
 
             '''''' imprimir labels p00
             For ii = 0 To 2
@@ -130,6 +131,7 @@ Partial Public Class CPmain
             impx = P2_Dib.Width * ie
             impy = P2_Dib.Height * ie
             e.Graphics.DrawImage(bm, impab, impal, impx, impy) '''e.g.imprimir/dibujar imagen }
+            bm.Dispose()
             For i = 0 To totp2c - 1
                 ' Only direct children of the tab print here. Group members are printed by the
                 ' group branch below.

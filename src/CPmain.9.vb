@@ -36,6 +36,7 @@ Partial Public Class CPmain
             Dim k2pc2 As Integer = (pp00.Height * ke)
             e.Graphics.DrawImage(Im, f2pc, g2pc, _
                                  k2pc, k2pc2)
+            Im.Dispose()
             'Etiquetas:
             For m = 0 To 2 'tipo leyenda de labels
                 e.Graphics.DrawString(pl(CInt(m)).Text, _
@@ -187,6 +188,7 @@ Partial Public Class CPmain
             k2pc = CInt(P2_Dib.Width * ke)
             Dim k2pc2 As Integer = CInt(P2_Dib.Height * ke)
             e.Graphics.DrawImage(Im, f2pc, g2pc, k2pc, k2pc2)
+            Im.Dispose()
             For r = 0 To (totp2c - 1)
                 ' Only controls placed directly on Punz98 are drawn at their own stored position;
                 ' p2c1 and p2c2 get fonts 1.2 times larger.

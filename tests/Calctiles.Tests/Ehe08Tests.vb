@@ -21,6 +21,20 @@ Public Class Ehe08Tests
                          End Sub)
     End Sub
 
+    ' A circular column of b = 1 m, over twice 1,5·d: u0 at the façade is π·b/2, and at the corner
+    ' the outer perimeter takes l once, as the rectangular corner does.
+    <Fact>
+    Public Sub ElPilarCircularAnchoEnFachadaYEnEsquina()
+        Ui.ConFormulario(Sub(f)
+                             f.ph01.Checked = True
+                             f.px05.Text = "1"
+                             f.pc05.SelectedIndex = 2
+                             Assert.Equal(Math.PI / 2, Ui.Num(f.pr32.Text), 5)
+                             f.pc05.SelectedIndex = 3
+                             Assert.Equal(2 + Ui.Num(f.pr21.Text) * Math.Sqrt(2), Ui.Num(f.pr24.Text), 5)
+                         End Sub)
+    End Sub
+
     ' pr38 = 0,926 * 700 / Fsd: 690 kN gives 0,9396 (digits 93, blanked), 661 kN gives 0,9808 (98).
     <Theory>
     <InlineData("690", True)>

@@ -113,8 +113,8 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Closes the form, and finalizes what it left (the program's Load keeps graphics it never
-    ''' disposes) here, on this thread, rather than at the test process's exit, where it hung once.
+    ''' Closes the form, and finalizes what it left (the program makes fonts it never disposes)
+    ''' here, on this thread, rather than at the test process's exit, where it hung once.
     ''' </summary>
     Public Sub Cerrar(ByVal f As Form)
         f.Close()
