@@ -1,4 +1,3 @@
-Imports Calcútiles.rDutiles
 Partial Public Class CPmain
     Inherits System.Windows.Forms.Form
 

@@ -114,7 +114,7 @@ Partial Public Class CPmain
 
     End Sub
     Private Sub a_combos(ByVal cual)
-        Dim n, i, c
+        Dim n
         '
         '----------------------------------------  DEVUELVE TODOS LOS PROYECTOS Y ELEMENTOS GUARDADOS
         If a_textos(0, 0) = 0 Then
@@ -157,7 +157,7 @@ Partial Public Class CPmain
 
     End Sub
     Private Sub a_botones(ByVal solapa, ByVal proy, ByVal elem)
-        Dim si, n
+        Dim n
         Dim lee
         Dim fb01r, fb00g, fb00r, fb02i
         '
@@ -234,7 +234,6 @@ Partial Public Class CPmain
         '------------------------------------------------------------------- ACTUALIZA TODO.dat
         Dim a_reg2 As String
         Dim o, n
-        Dim c As Integer
         '
         If a_reg(0) = 0 Then Exit Sub
         a_reg2 = ""
@@ -284,10 +283,7 @@ Partial Public Class CPmain
         ' cual = 1 ... lee siguientes
         ' cual = 2 ... lee primer proyecto o estado
         Static i = 0
-        Dim valor
-        Dim n, o, ox, r, c, c2
-        Dim reg(0 To 1) As Byte
-        Dim r2 = ""
+        Dim n, ox, c
         '
         If My.Computer.FileSystem.FileExists(a_nombre) = False Then
             a_inicia()
@@ -339,7 +335,6 @@ Partial Public Class CPmain
     End Sub
     Private Sub a_sol_a_reg(ByVal solapa)
         Dim o, n
-        Dim m
         '
         a_reg(1) = Val(solapa)
         n = 0

@@ -41,9 +41,6 @@ Partial Public Class CPmain
         End If
     End Sub
     Private Sub a_regborra(ByVal solapa, ByVal proy, ByVal elem)
-        Dim i As Byte()
-        ReDim i(1)
-        Dim a_nom = ""
         Static a_ind = 0
         Dim ind, ii, a
 

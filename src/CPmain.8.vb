@@ -20,7 +20,7 @@ Partial Public Class CPmain
     ''' a control at x = 100 prints at (25 + 100) * 2 = 250, which is 50 + 200.
     ''' </summary>
     Public Sub Imp_area_print(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-        Dim ii, jj, i, j
+        Dim ii, i, j
         Dim ie = CPimprimir.ieimp
         Dim j0 = CPimprimir.im_sup / CPimprimir.ieimp
         Dim i0 = CPimprimir.im_iz / CPimprimir.ieimp
