@@ -2,200 +2,187 @@ Partial Public Class CPmain
     Inherits System.Windows.Forms.Form
 
     Private Sub C_Calcula()
-        Dim elemv(6), elemw(6) As Object
-        Dim validos(6), validow(6) As Object
-        Dim elemx(8), elemy(8) As Object
-        Dim validox(8), validoy(8) As Object
+        Dim supx_cada(6), supy_cada(6) As Object
+        Dim infx_cada(6), infy_cada(6) As Object
+        Dim supx_sueltas(8), supy_sueltas(8) As Object
+        Dim infx_sueltas(8), infy_sueltas(8) As Object
 
-        elemv(0) = nval(TextBox25.Text) 'v1
-        elemv(1) = nval(ComboBox11.Text)  'v2
-        elemv(2) = nval(TextBox13.Text)  'v3
-        elemv(3) = nval(TextBox24.Text)  'v4
-        elemv(4) = nval(ComboBox12.Text)  'v5
-        elemv(5) = nval(TextBox14.Text)  'v6
+        supx_cada(0) = nval(TextBox25.Text)
+        supx_cada(1) = nval(ComboBox11.Text)
+        supx_cada(2) = nval(TextBox13.Text)
+        supx_cada(3) = nval(TextBox24.Text)
+        supx_cada(4) = nval(ComboBox12.Text)
+        supx_cada(5) = nval(TextBox14.Text)
+        supy_cada(0) = nval(TextBox30.Text)
+        supy_cada(1) = nval(ComboBox7.Text)
+        supy_cada(2) = nval(TextBox18.Text)
+        supy_cada(3) = nval(TextBox31.Text)
+        supy_cada(4) = nval(ComboBox8.Text)
+        supy_cada(5) = nval(TextBox19.Text)
+        infx_cada(0) = nval(TextBox46.Text)
+        infx_cada(1) = nval(ComboBox21.Text)
+        infx_cada(2) = nval(TextBox40.Text)
+        infx_cada(3) = nval(TextBox47.Text)
+        infx_cada(4) = nval(ComboBox22.Text)
+        infx_cada(5) = nval(TextBox41.Text)
+        infy_cada(0) = nval(TextBox38.Text)
+        infy_cada(1) = nval(ComboBox15.Text)
+        infy_cada(2) = nval(TextBox32.Text)
+        infy_cada(3) = nval(TextBox39.Text)
+        infy_cada(4) = nval(ComboBox16.Text)
+        infy_cada(5) = nval(TextBox33.Text)
+        supx_sueltas(0) = nval(TextBox20.Text)
+        supx_sueltas(1) = nval(ComboBox4.Text)
+        supx_sueltas(2) = nval(TextBox15.Text)
+        supx_sueltas(3) = nval(ComboBox3.Text)
+        supx_sueltas(4) = nval(TextBox16.Text)
+        supx_sueltas(5) = nval(ComboBox5.Text)
+        supx_sueltas(6) = nval(TextBox23.Text)
+        supx_sueltas(7) = nval(ComboBox6.Text)
+        supy_sueltas(0) = nval(TextBox26.Text)
+        supy_sueltas(1) = nval(ComboBox9.Text)
+        supy_sueltas(2) = nval(TextBox27.Text)
+        supy_sueltas(3) = nval(ComboBox10.Text)
+        supy_sueltas(4) = nval(TextBox28.Text)
+        supy_sueltas(5) = nval(ComboBox13.Text)
+        supy_sueltas(6) = nval(TextBox29.Text)
+        supy_sueltas(7) = nval(ComboBox14.Text)
+        infx_sueltas(0) = nval(TextBox42.Text)
+        infx_sueltas(1) = nval(ComboBox23.Text)
+        infx_sueltas(2) = nval(TextBox43.Text)
+        infx_sueltas(3) = nval(ComboBox24.Text)
+        infx_sueltas(4) = nval(TextBox44.Text)
+        infx_sueltas(5) = nval(ComboBox25.Text)
+        infx_sueltas(6) = nval(TextBox45.Text)
+        infx_sueltas(7) = nval(ComboBox26.Text)
+        infy_sueltas(0) = nval(TextBox34.Text)
+        infy_sueltas(1) = nval(ComboBox17.Text)
+        infy_sueltas(2) = nval(TextBox35.Text)
+        infy_sueltas(3) = nval(ComboBox18.Text)
+        infy_sueltas(4) = nval(TextBox36.Text)
+        infy_sueltas(5) = nval(ComboBox19.Text)
+        infy_sueltas(6) = nval(TextBox37.Text)
+        infy_sueltas(7) = nval(ComboBox20.Text)
+        Dim canto As Object = nval(TextBox49.Text)
+        Dim recubrimiento As Object = nval(TextBox17.Text)
+        Dim diametro_traccion As Object = nval(ComboBox27.Text)
+        Dim ambito_by As Object = nval(TextBox22.Text)
+        Dim ambito_bx As Object = nval(TextBox21.Text)
+        Dim area_supx As Object
+        Dim area_supy As Object
+        Dim area_infx As Object
+        Dim area_infy As Object
+        Dim area_supx_sueltas As Object(), area_supy_sueltas As Object()
+        Dim area_infx_sueltas As Object(), area_infy_sueltas As Object()
+        Dim area_supx_cada As Object()
+        Dim area_supy_cada As Object()
+        Dim area_infx_cada As Object()
+        Dim area_infy_cada As Object()
+        ReDim area_supx_cada(2), area_supy_cada(2), area_infx_cada(2), area_infy_cada(2)
 
-        elemw(0) = nval(TextBox30.Text)   'v7
-        elemw(1) = nval(ComboBox7.Text) 'v8
-        elemw(2) = nval(TextBox18.Text) 'v9
-
-        elemw(3) = nval(TextBox31.Text) 'v10
-        elemw(4) = nval(ComboBox8.Text) 'v11
-        elemw(5) = nval(TextBox19.Text) 'v12
-
-        validos(0) = nval(TextBox46.Text)  'm1
-        validos(1) = nval(ComboBox21.Text)  'm2
-        validos(2) = nval(TextBox40.Text)  'm3
-        validos(3) = nval(TextBox47.Text)  'm4
-        validos(4) = nval(ComboBox22.Text)  'm5
-        validos(5) = nval(TextBox41.Text)  'm6
-
-        validow(0) = nval(TextBox38.Text)   'm7
-        validow(1) = nval(ComboBox15.Text) 'm8
-        validow(2) = nval(TextBox32.Text) 'm9
-
-        validow(3) = nval(TextBox39.Text) 'm10
-        validow(4) = nval(ComboBox16.Text) 'm11
-        validow(5) = nval(TextBox33.Text) 'm12
-
-        elemx(0) = nval(TextBox20.Text)  'x1
-        elemx(1) = nval(ComboBox4.Text)  'x2
-        elemx(2) = nval(TextBox15.Text)  'x3
-        elemx(3) = nval(ComboBox3.Text)  'x4
-        elemx(4) = nval(TextBox16.Text)  'x5
-        elemx(5) = nval(ComboBox5.Text)  'x6
-        elemx(6) = nval(TextBox23.Text)  'x7
-        elemx(7) = nval(ComboBox6.Text)  'x8
-
-        elemy(0) = nval(TextBox26.Text)  'y1
-        elemy(1) = nval(ComboBox9.Text)   'y2
-        elemy(2) = nval(TextBox27.Text)  'y3
-        elemy(3) = nval(ComboBox10.Text)  'y4
-        elemy(4) = nval(TextBox28.Text)  'y5
-        elemy(5) = nval(ComboBox13.Text)   'y6
-        elemy(6) = nval(TextBox29.Text)    'y7
-        elemy(7) = nval(ComboBox14.Text)   'y8
-
-        validox(0) = nval(TextBox42.Text)  'w1
-        validox(1) = nval(ComboBox23.Text)    'w2
-        validox(2) = nval(TextBox43.Text)  'w3
-        validox(3) = nval(ComboBox24.Text)    'w4
-        validox(4) = nval(TextBox44.Text)  'w5
-        validox(5) = nval(ComboBox25.Text)    'w6
-        validox(6) = nval(TextBox45.Text)  'w7
-        validox(7) = nval(ComboBox26.Text)    'w8
-
-        validoy(0) = nval(TextBox34.Text)    'z1
-        validoy(1) = nval(ComboBox17.Text)   'z2
-        validoy(2) = nval(TextBox35.Text)  'z3
-        validoy(3) = nval(ComboBox18.Text)   'z4
-        validoy(4) = nval(TextBox36.Text)    'z5
-        validoy(5) = nval(ComboBox19.Text)   'z6
-        validoy(6) = nval(TextBox37.Text)    'z7
-        validoy(7) = nval(ComboBox20.Text)    'z8
-
-        Dim Pz17aril As Object = nval(TextBox49.Text)   'ew18
-        Dim pzam_Ch2g8 As Object = nval(TextBox17.Text)    'ex6
-        Dim pzam_wch2 As Object = nval(ComboBox27.Text)  'ey6
-        Dim Pz19tcla As Object = nval(TextBox22.Text)  'f1
-        Dim pzam_Ch2g7 As Object = nval(TextBox21.Text)  'f2
-
-        Dim PzamVh2 As Object  'f3
-        Dim PzamSh2 As Object  'f4
-        Dim CpleVh2 As Object  'e6
-        Dim CpleSh2 As Object  'e5
-        Dim PzamVv1 As Object(), PzamSv1 As Object()  'x6,7,8
-        Dim CpleVh1 As Object(), CpleSh1 As Object()  'y6,7,8
-
-        Dim Pz04b As Object()   'c6,7,8
-        Dim Pz09tb As Object()  'd6,7,8
-        Dim Cp02a As Object()  'a6,7,8
-        Dim Cp03b As Object()  'b6,7,8
-
-        ReDim Pz04b(2), Pz09tb(2), Cp02a(2), Cp03b(2)
-
-        ReDim PzamVv1(4), PzamSv1(4), CpleVh1(4), CpleSh1(4)
+        ReDim area_supx_sueltas(4), area_supy_sueltas(4), area_infx_sueltas(4), area_infy_sueltas(4)
 
         ' pi*(d/20)^2 is the area of one bar of diameter d, since d/20 is half of d/10. For d = 12
-        ' the area is 1.131. With 1 in elemv(0), a factor of 1 and a spacing of 20, the result is
-        ' 1.131*100/20 = 5.65.
-        Pz04b(0) = pi * ((elemv(1) / 20) ^ 2) * elemv(0) * pzam_Ch2g7 * 100 / elemv(2)
-        Label197.Text = Pz04b(0)
-        Pz04b(1) = pi * ((elemv(4) / 20) ^ 2) * elemv(3) * pzam_Ch2g7 * 100 / elemv(5)
-        Label202.Text = Pz04b(1)
-        Pz09tb(0) = pi * ((elemw(1) / 20) ^ 2) * elemw(0) * Pz19tcla * 100 / elemw(2)
-        Label251.Text = Pz09tb(0)
-        Pz09tb(1) = pi * ((elemw(4) / 20) ^ 2) * elemw(3) * Pz19tcla * 100 / elemw(5)
-        Label249.Text = Pz09tb(1)
-        Cp02a(0) = pi * ((validos(1) / 20) ^ 2) * validos(0) * pzam_Ch2g7 * 100 / validos(2)
-        Label317.Text = Cp02a(0)
-        Cp02a(1) = pi * ((validos(4) / 20) ^ 2) * validos(3) * pzam_Ch2g7 * 100 / validos(5)
-        Label315.Text = Cp02a(1)
-        Cp03b(0) = pi * ((validow(1) / 20) ^ 2) * validow(0) * Pz19tcla * 100 / validow(2)
-        Label284.Text = Cp03b(0)
-        Cp03b(1) = pi * ((validow(4) / 20) ^ 2) * validow(3) * Pz19tcla * 100 / validow(5)
-        Label282.Text = Cp03b(1)
-        ' Terms for the second layer have no spacing or factor, so they add a plain bar area to
-        ' the sum.
-        PzamVv1(0) = (pi * ((elemx(1) / 20) ^ 2) * elemx(0))
-        Label216.Text = PzamVv1(0)
-        PzamVv1(1) = (pi * ((elemx(3) / 20) ^ 2) * elemx(2))
-        Label204.Text = PzamVv1(1)
-        PzamVv1(2) = (pi * ((elemx(5) / 20) ^ 2) * elemx(4))
-        Label220.Text = PzamVv1(2)
-        PzamVv1(3) = (pi * ((elemx(7) / 20) ^ 2) * elemx(6))
-        Label218.Text = PzamVv1(3)
-        PzamSv1(0) = (pi * ((elemy(1) / 20) ^ 2) * elemy(0))
-        Label247.Text = PzamSv1(0)
-        PzamSv1(1) = (pi * ((elemy(3) / 20) ^ 2) * elemy(2))
-        Label245.Text = PzamSv1(1)
-        PzamSv1(2) = (pi * ((elemy(5) / 20) ^ 2) * elemy(4))
-        Label243.Text = PzamSv1(2)
-        PzamSv1(3) = (pi * ((elemy(7) / 20) ^ 2) * elemy(6))
-        Label241.Text = PzamSv1(3)
-        CpleVh1(0) = (pi * ((validox(1) / 20) ^ 2) * validox(0))
+        ' the area is 1.131. With 1 in supx_cada(0), a band width of 1 and a spacing of 20, the
+        ' result is 1.131*100/20 = 5.65.
+        area_supx_cada(0) = pi * ((supx_cada(1) / 20) ^ 2) * supx_cada(0) * ambito_bx * 100 / supx_cada(2)
+        Label197.Text = area_supx_cada(0)
+        area_supx_cada(1) = pi * ((supx_cada(4) / 20) ^ 2) * supx_cada(3) * ambito_bx * 100 / supx_cada(5)
+        Label202.Text = area_supx_cada(1)
+        area_supy_cada(0) = pi * ((supy_cada(1) / 20) ^ 2) * supy_cada(0) * ambito_by * 100 / supy_cada(2)
+        Label251.Text = area_supy_cada(0)
+        area_supy_cada(1) = pi * ((supy_cada(4) / 20) ^ 2) * supy_cada(3) * ambito_by * 100 / supy_cada(5)
+        Label249.Text = area_supy_cada(1)
+        area_infx_cada(0) = pi * ((infx_cada(1) / 20) ^ 2) * infx_cada(0) * ambito_bx * 100 / infx_cada(2)
+        Label317.Text = area_infx_cada(0)
+        area_infx_cada(1) = pi * ((infx_cada(4) / 20) ^ 2) * infx_cada(3) * ambito_bx * 100 / infx_cada(5)
+        Label315.Text = area_infx_cada(1)
+        area_infy_cada(0) = pi * ((infy_cada(1) / 20) ^ 2) * infy_cada(0) * ambito_by * 100 / infy_cada(2)
+        Label284.Text = area_infy_cada(0)
+        area_infy_cada(1) = pi * ((infy_cada(4) / 20) ^ 2) * infy_cada(3) * ambito_by * 100 / infy_cada(5)
+        Label282.Text = area_infy_cada(1)
+        ' Rows given as a number of bars have no spacing or band width, so they add a plain bar
+        ' area to the sum.
+        area_supx_sueltas(0) = (pi * ((supx_sueltas(1) / 20) ^ 2) * supx_sueltas(0))
+        Label216.Text = area_supx_sueltas(0)
+        area_supx_sueltas(1) = (pi * ((supx_sueltas(3) / 20) ^ 2) * supx_sueltas(2))
+        Label204.Text = area_supx_sueltas(1)
+        area_supx_sueltas(2) = (pi * ((supx_sueltas(5) / 20) ^ 2) * supx_sueltas(4))
+        Label220.Text = area_supx_sueltas(2)
+        area_supx_sueltas(3) = (pi * ((supx_sueltas(7) / 20) ^ 2) * supx_sueltas(6))
+        Label218.Text = area_supx_sueltas(3)
+        area_supy_sueltas(0) = (pi * ((supy_sueltas(1) / 20) ^ 2) * supy_sueltas(0))
+        Label247.Text = area_supy_sueltas(0)
+        area_supy_sueltas(1) = (pi * ((supy_sueltas(3) / 20) ^ 2) * supy_sueltas(2))
+        Label245.Text = area_supy_sueltas(1)
+        area_supy_sueltas(2) = (pi * ((supy_sueltas(5) / 20) ^ 2) * supy_sueltas(4))
+        Label243.Text = area_supy_sueltas(2)
+        area_supy_sueltas(3) = (pi * ((supy_sueltas(7) / 20) ^ 2) * supy_sueltas(6))
+        Label241.Text = area_supy_sueltas(3)
+        area_infx_sueltas(0) = (pi * ((infx_sueltas(1) / 20) ^ 2) * infx_sueltas(0))
 
-        Label313.Text = CpleVh1(0)
-        CpleVh1(1) = (pi * ((validox(3) / 20) ^ 2) * validox(2))
-        Label311.Text = CpleVh1(1)
-        CpleVh1(2) = (pi * ((validox(5) / 20) ^ 2) * validox(4))
-        Label309.Text = CpleVh1(2)
-        CpleVh1(3) = (pi * ((validox(7) / 20) ^ 2) * validox(6))
-        Label307.Text = CpleVh1(3)
-        CpleSh1(0) = (pi * ((validoy(1) / 20) ^ 2) * validoy(0))
-        Label280.Text = CpleSh1(0)
-        CpleSh1(1) = (pi * ((validoy(3) / 20) ^ 2) * validoy(2))
-        Label278.Text = CpleSh1(1)
-        CpleSh1(2) = (pi * ((validoy(5) / 20) ^ 2) * validoy(4))
-        Label276.Text = CpleSh1(2)
-        CpleSh1(3) = (pi * ((validoy(7) / 20) ^ 2) * validoy(6))
-        Label274.Text = CpleSh1(3)
+        Label313.Text = area_infx_sueltas(0)
+        area_infx_sueltas(1) = (pi * ((infx_sueltas(3) / 20) ^ 2) * infx_sueltas(2))
+        Label311.Text = area_infx_sueltas(1)
+        area_infx_sueltas(2) = (pi * ((infx_sueltas(5) / 20) ^ 2) * infx_sueltas(4))
+        Label309.Text = area_infx_sueltas(2)
+        area_infx_sueltas(3) = (pi * ((infx_sueltas(7) / 20) ^ 2) * infx_sueltas(6))
+        Label307.Text = area_infx_sueltas(3)
+        area_infy_sueltas(0) = (pi * ((infy_sueltas(1) / 20) ^ 2) * infy_sueltas(0))
+        Label280.Text = area_infy_sueltas(0)
+        area_infy_sueltas(1) = (pi * ((infy_sueltas(3) / 20) ^ 2) * infy_sueltas(2))
+        Label278.Text = area_infy_sueltas(1)
+        area_infy_sueltas(2) = (pi * ((infy_sueltas(5) / 20) ^ 2) * infy_sueltas(4))
+        Label276.Text = area_infy_sueltas(2)
+        area_infy_sueltas(3) = (pi * ((infy_sueltas(7) / 20) ^ 2) * infy_sueltas(6))
+        Label274.Text = area_infy_sueltas(3)
         ' Each direction total is the two spaced terms plus the four plain bar terms.
-        PzamVh2 = Pz04b(0) + Pz04b(1) + PzamVv1(0) + PzamVv1(1) + PzamVv1(2) + PzamVv1(3)
-        Label229.Text = PzamVh2
-        PzamSh2 = Pz09tb(0) + Pz09tb(1) + PzamSv1(0) + PzamSv1(1) + PzamSv1(2) + PzamSv1(3)
-        Label232.Text = PzamSh2
-        CpleVh2 = Cp02a(0) + Cp02a(1) + CpleVh1(0) + CpleVh1(1) + CpleVh1(2) + CpleVh1(3)
-        Label298.Text = CpleVh2
-        CpleSh2 = Cp03b(0) + Cp03b(1) + CpleSh1(0) + CpleSh1(1) + CpleSh1(2) + CpleSh1(3)
-        Label265.Text = CpleSh2
+        area_supx = area_supx_cada(0) + area_supx_cada(1) + area_supx_sueltas(0) + area_supx_sueltas(1) + area_supx_sueltas(2) + area_supx_sueltas(3)
+        Label229.Text = area_supx
+        area_supy = area_supy_cada(0) + area_supy_cada(1) + area_supy_sueltas(0) + area_supy_sueltas(1) + area_supy_sueltas(2) + area_supy_sueltas(3)
+        Label232.Text = area_supy
+        area_infx = area_infx_cada(0) + area_infx_cada(1) + area_infx_sueltas(0) + area_infx_sueltas(1) + area_infx_sueltas(2) + area_infx_sueltas(3)
+        Label298.Text = area_infx
+        area_infy = area_infy_cada(0) + area_infy_cada(1) + area_infy_sueltas(0) + area_infy_sueltas(1) + area_infy_sueltas(2) + area_infy_sueltas(3)
+        Label265.Text = area_infy
 
 
         ' Effective depth is the value in TextBox49 minus the values in TextBox17 and ComboBox27,
         ' each divided by 1000. A negative result is clamped to zero so a negative depth is never
         ' shown or used.
-        Dim pzam_Hv As Object = Pz17aril - pzam_Ch2g8 / 1000 - pzam_wch2 / 1000
-        If pzam_Hv < 0 Then pzam_Hv = 0
-        Label354.Text = pzam_Hv
+        Dim canto_util As Object = canto - recubrimiento / 1000 - diametro_traccion / 1000
+        If canto_util < 0 Then canto_util = 0
+        Label354.Text = canto_util
 
 
-        ' The ratio is area / (factor * depth * 10), using the same factor as the first-layer
-        ' terms. An area of 5.65 with factor 1 and depth 0.15 gives 5.65/1.5 = 3.77.
-        Dim pzam_za As Object = PzamVh2 / (pzam_Ch2g7 * pzam_Hv * 10)
-        Label267.Text = pzam_za
-        Dim pzam_zs As Object = PzamSh2 / (Pz19tcla * pzam_Hv * 10)
-        Label235.Text = pzam_zs
-        ' The combined ratio is the geometric mean of the two directions. With za = 0.4 and zs =
-        ' 0.9, it is sqrt(0.36) = 0.6.
-        Dim pzam_Qs As Object = (pzam_za * pzam_zs) ^ 0.5 'Raizegulada
-        Label234.Text = pzam_Qs
-        Label71.Text = pzam_Qs
+        ' The ratio is area / (band width * depth * 10), using the same band width as the spaced
+        ' rows. An area of 5.65 with width 1 and depth 0.15 gives 5.65/1.5 = 3.77.
+        Dim rho_sx As Object = area_supx / (ambito_bx * canto_util * 10)
+        Label267.Text = rho_sx
+        Dim rho_sy As Object = area_supy / (ambito_by * canto_util * 10)
+        Label235.Text = rho_sy
+        ' The combined ratio is the geometric mean of the two directions. With rho_sx = 0.4 and
+        ' rho_sy = 0.9, it is sqrt(0.36) = 0.6.
+        Dim rho_s As Object = (rho_sx * rho_sy) ^ 0.5
+        Label234.Text = rho_s
+        Label71.Text = rho_s
 
-        Dim cple_za As Object = CpleVh2 / (pzam_Ch2g7 * pzam_Hv * 10)
-        Label336.Text = cple_za
-        Dim cple_zs As Object = CpleSh2 / (Pz19tcla * pzam_Hv * 10)
-        Label335.Text = cple_zs
-        Dim cple_Qs As Object = (cple_za * cple_zs) ^ 0.5 'Raizegulada
-        Label334.Text = cple_Qs
+        Dim rho_ix As Object = area_infx / (ambito_bx * canto_util * 10)
+        Label336.Text = rho_ix
+        Dim rho_iy As Object = area_infy / (ambito_by * canto_util * 10)
+        Label335.Text = rho_iy
+        Dim rho_i As Object = (rho_ix * rho_iy) ^ 0.5
+        Label334.Text = rho_i
 
-        ' The total ratio sums the areas before dividing, so it is not the sum of the zone and
-        ' second-block ratios.
-        Dim total_za As Object = (PzamVh2 + CpleVh2) / (pzam_Ch2g7 * pzam_Hv * 10)
-        Label360.Text = total_za
-        Dim total_zs As Object = (PzamSh2 + CpleSh2) / (Pz19tcla * pzam_Hv * 10)
-        Label350.Text = total_zs
-        Dim total_Qs As Object = (total_za * total_zs) ^ 0.5 'Raizegulada
-        Label346.Text = total_Qs
-        Label72.Text = total_Qs
+        ' The total ratio sums the areas before dividing, so it is not the sum of the upper and
+        ' lower ratios.
+        Dim rho_x As Object = (area_supx + area_infx) / (ambito_bx * canto_util * 10)
+        Label360.Text = rho_x
+        Dim rho_y As Object = (area_supy + area_infy) / (ambito_by * canto_util * 10)
+        Label350.Text = rho_y
+        Dim rho_total As Object = (rho_x * rho_y) ^ 0.5
+        Label346.Text = rho_total
+        Label72.Text = rho_total
 
     End Sub
 
