@@ -53,13 +53,13 @@ Partial Public Class CPmain
         End If
 
         'tensión última de cálculo del acero
-        Dim es As Object : es = (nval(pc03.Text) / nval(px01.Text))
+        Dim fyd As Object : fyd = (nval(pc03.Text) / nval(px01.Text))
         ' The steel design stress is capped at 400. For example 500 / 1.15 = 434.8 is stored as
         ' 400.
-        If es > 400 Then
+        If fyd > 400 Then
             pr08.Text = (400)
         Else
-            pr08.Text = (es)
+            pr08.Text = (fyd)
         End If
         'canto útil
         pr09.Text = (nval(px02.Text) - (nval(px03.Text) / 1000) - (nval(pc04.Text) / 1000))
@@ -69,11 +69,11 @@ Partial Public Class CPmain
 
         ' d is in metres, so 0.2 / d equals 200 / d in mm. d = 0.2 gives 2, d = 0.5 gives 1.632,
         ' and the result never exceeds 2.
-        Dim ctensiones As Object : ctensiones = (1 + ((0.2 / nval(pr09.Text)) ^ 0.5))
-        If ctensiones > 2 Then
+        Dim xi As Object : xi = (1 + ((0.2 / nval(pr09.Text)) ^ 0.5))
+        If xi > 2 Then
             pr11.Text = (2)
         Else
-            pr11.Text = (ctensiones)
+            pr11.Text = (xi)
         End If
 
         ' When ph01 is checked the column is circular and px05 stands for both sides, so px06 is
@@ -87,27 +87,27 @@ Partial Public Class CPmain
             pl19.Enabled = False
             px06.Enabled = False
         End If
-        Dim rw_p As Object : rw_p = nval(px15.Text)
+        Dim tlim As Object : tlim = nval(px15.Text)
 
-        ' rw_p is floored at 1 so that (rw_p - 1) is never negative. The raw px15 is still used
+        ' tlim is floored at 1 so that (tlim - 1) is never negative. The raw px15 is still used
         ' for the zero test below.
-        If rw_p < 1 Then rw_p = 1
+        If tlim < 1 Then tlim = 1
         ' In VB, True converts to -1, so -px13 * (px15 <> 0) adds px13 only when px15 is non-zero.
         ' The sum is divided by 100 to give metres. 200 * d / 100 is 2d.
-        pr21.Text = (((-(nval(px13.Text))) * (nval(px15.Text) <> 0)) + ((rw_p - 1) * nval(px12.Text)) + (200 * nval(pr09.Text))) / 100
-        Dim rw_t, ruef_1, ruef_2 As Object : ruef_1 = "" : rw_t = ""
-        ' Unchecked uses √2 times l in the outer perimeter, and checked uses 2. ruef_2 only pads
+        pr21.Text = (((-(nval(px13.Text))) * (nval(px15.Text) <> 0)) + ((tlim - 1) * nval(px12.Text)) + (200 * nval(pr09.Text))) / 100
+        Dim razon, factor_l, espacio As Object : factor_l = "" : razon = ""
+        ' Unchecked uses √2 times l in the outer perimeter, and checked uses 2. espacio only pads
         ' the label.
         If Me.ph02.Checked = False Then
-            rw_t = "√2"
-            ruef_1 = 2 ^ 0.5
+            razon = "√2"
+            factor_l = 2 ^ 0.5
             pr23.Text = "_"
-            ruef_2 = ""
+            espacio = ""
         Else
-            rw_t = "2"
-            ruef_1 = 2
+            razon = "2"
+            factor_l = 2
             pr23.Text = ""
-            ruef_2 = "  "
+            espacio = "  "
         End If
         'ESTRUCTURAS(ACTIVO)***************************************************************
         'ESTRUCTURAS(ACTIVO)***************************************************************
@@ -124,8 +124,8 @@ Partial Public Class CPmain
                 pr13.Text = 2 * ((2 * pi * nval(pr09.Text)) + nval(px05.Text) + nval(px06.Text))
                 pr14.Text = (4 * nval(pr09.Text)) + nval(px05.Text)
                 pr15.Text = (4 * nval(pr09.Text)) + nval(px06.Text)
-                pr24.Text = ((2 * nval(px05.Text)) + (2 * nval(px06.Text))) + ((4 * nval(pr21.Text)) * ruef_1)
-                pr22.Text = ruef_2 + " unef = 2b + 2h + 4 * l * " + rw_t + " ="
+                pr24.Text = ((2 * nval(px05.Text)) + (2 * nval(px06.Text))) + ((4 * nval(pr21.Text)) * factor_l)
+                pr22.Text = espacio + " unef = 2b + 2h + 4 * l * " + razon + " ="
                 pr25.Text = (2 * nval(pr21.Text)) + nval(px05.Text)
                 pr26.Text = (2 * nval(pr21.Text)) + nval(px06.Text)
                 pr32.Text = 2 * (nval(px05.Text) + nval(px06.Text))
@@ -138,8 +138,8 @@ Partial Public Class CPmain
                 pr13.Text = 2 * pi * ((2 * nval(pr09.Text)) + (nval(px05.Text) / 2))
                 pr14.Text = (4 * nval(pr09.Text)) + nval(px05.Text)
                 pr15.Text = (4 * nval(pr09.Text)) + nval(px05.Text)
-                pr24.Text = (4 * nval(px05.Text)) + ((4 * nval(pr21.Text)) * ruef_1)
-                pr22.Text = ruef_2 + "           unef = 4b + 4 * l * " + rw_t + " ="
+                pr24.Text = (4 * nval(px05.Text)) + ((4 * nval(pr21.Text)) * factor_l)
+                pr22.Text = espacio + "           unef = 4b + 4 * l * " + razon + " ="
                 pr25.Text = (2 * nval(pr21.Text)) + nval(px05.Text)
                 pr26.Text = (2 * nval(pr21.Text)) + nval(px05.Text)
                 pr32.Text = pi * nval(px05.Text)
@@ -156,8 +156,8 @@ Partial Public Class CPmain
                     pr13.Text = (pi * 2 * nval(pr09.Text)) + (2 * nval(px05.Text)) + nval(px06.Text)
                     pr14.Text = (2 * nval(pr09.Text)) + nval(px05.Text)
                     pr15.Text = (4 * nval(pr09.Text)) + nval(px06.Text)
-                    pr24.Text = (2 * nval(px05.Text)) + nval(px06.Text) + ((2 * nval(pr21.Text)) * ruef_1)
-                    pr22.Text = ruef_2 + "    unef = 2b + h + 2 * l * " + rw_t + " ="
+                    pr24.Text = (2 * nval(px05.Text)) + nval(px06.Text) + ((2 * nval(pr21.Text)) * factor_l)
+                    pr22.Text = espacio + "    unef = 2b + h + 2 * l * " + razon + " ="
                     pr25.Text = (nval(pr21.Text)) + nval(px05.Text)
                     pr26.Text = (2 * nval(pr21.Text)) + nval(px06.Text)
 
@@ -177,8 +177,8 @@ Partial Public Class CPmain
                     pr13.Text = pi * ((2 * nval(pr09.Text)) + (nval(px05.Text) / 2)) + (nval(px05.Text))
                     pr14.Text = (2 * nval(pr09.Text)) + nval(px05.Text)
                     pr15.Text = (4 * nval(pr09.Text)) + nval(px05.Text)
-                    pr24.Text = (3 * nval(px05.Text)) + ((2 * nval(pr21.Text)) * ruef_1)
-                    pr22.Text = ruef_2 + "        unef = 3 * b + 2 * l * " + rw_t + " ="
+                    pr24.Text = (3 * nval(px05.Text)) + ((2 * nval(pr21.Text)) * factor_l)
+                    pr22.Text = espacio + "        unef = 3 * b + 2 * l * " + razon + " ="
                     pr25.Text = nval(pr21.Text) + (nval(px05.Text))
                     pr26.Text = (2 * nval(pr21.Text)) + nval(px05.Text)
 
@@ -205,8 +205,8 @@ Partial Public Class CPmain
                     pr13.Text = (pi * nval(pr09.Text)) + nval(px05.Text) + nval(px06.Text)
                     pr14.Text = (2 * nval(pr09.Text)) + nval(px05.Text)
                     pr15.Text = (2 * nval(pr09.Text)) + nval(px06.Text)
-                    pr24.Text = nval(px05.Text) + nval(px06.Text) + (nval(pr21.Text) * ruef_1)
-                    pr22.Text = ruef_2 + "             unef = b + h + l * " + rw_t + " ="
+                    pr24.Text = nval(px05.Text) + nval(px06.Text) + (nval(pr21.Text) * factor_l)
+                    pr22.Text = espacio + "             unef = b + h + l * " + razon + " ="
                     pr25.Text = nval(pr21.Text) + (nval(px05.Text))
                     pr26.Text = nval(pr21.Text) + (nval(px06.Text))
 
@@ -243,8 +243,8 @@ Partial Public Class CPmain
                     pr13.Text = pi * (nval(pr09.Text) + (nval(px05.Text) / 4)) + nval(px05.Text)
                     pr14.Text = (2 * nval(pr09.Text)) + nval(px05.Text)
                     pr15.Text = (2 * nval(pr09.Text)) + nval(px05.Text)
-                    pr24.Text = (2 * nval(px05.Text)) + (nval(pr21.Text) * ruef_1)
-                    pr22.Text = ruef_2 + "                 unef = 2b + l * " + rw_t + " ="
+                    pr24.Text = (2 * nval(px05.Text)) + (nval(pr21.Text) * factor_l)
+                    pr22.Text = espacio + "                 unef = 2b + l * " + razon + " ="
                     pr25.Text = (nval(pr21.Text) + nval(px05.Text))
                     pr26.Text = (nval(pr21.Text) + nval(px05.Text))
 
@@ -268,54 +268,54 @@ Partial Public Class CPmain
             End If
         End If
 
-        Dim ang_ct As Object : ang_ct = nval(px04.Text)
-        ' Multiplying by (ang_ct > 0), which is -1 or 0, keeps a positive value and turns zero or
-        ' negative into 0. Combined with the cap, the percentage stays within 0..100.
-        ang_ct = ((-ang_ct) * (ang_ct > 0))
-        If ang_ct > 100 Then ang_ct = 100
+        Dim porcentaje As Object : porcentaje = nval(px04.Text)
+        ' Multiplying by (porcentaje > 0), which is -1 or 0, keeps a positive value and turns zero
+        ' or negative into 0. Combined with the cap, the percentage stays within 0..100.
+        porcentaje = ((-porcentaje) * (porcentaje > 0))
+        If porcentaje > 100 Then porcentaje = 100
 
         ' This must run after the geometry block because pr13 is overwritten in place. A
         ' percentage of 0 gives a zero perimeter.
-        pr13.Text = (nval(pr13.Text) * ang_ct) / 100
-        ang_ct = nval(px16.Text)
-        ang_ct = ((-ang_ct) * (ang_ct > 0))
-        If ang_ct > 100 Then ang_ct = 100
-        pr24.Text = (nval(pr24.Text) * ang_ct) / 100
+        pr13.Text = (nval(pr13.Text) * porcentaje) / 100
+        porcentaje = nval(px16.Text)
+        porcentaje = ((-porcentaje) * (porcentaje > 0))
+        If porcentaje > 100 Then porcentaje = 100
+        pr24.Text = (nval(pr24.Text) * porcentaje) / 100
 
         ' The result is compared with 12 N/mm² below, so it is taken as N/mm².
         pr16.Text = nval(px09.Text) / (nval(pr14.Text) * nval(px02.Text) * 1000)
         pr17.Text = nval(px10.Text) / (nval(pr15.Text) * nval(px02.Text) * 1000)
-        Dim txfcx_1, txfcx_2 As Object : txfcx_1 = "" : txfcx_2 = ""
-        txfcx_1 = ((nval(pr16.Text) + nval(pr17.Text)) / 2)
-        txfcx_2 = "σ'cd = (σ'cdx + σ'cdy) / 2 ="
+        Dim sigma_cd, sigma_cd_texto As Object : sigma_cd = "" : sigma_cd_texto = ""
+        sigma_cd = ((nval(pr16.Text) + nval(pr17.Text)) / 2)
+        sigma_cd_texto = "σ'cd = (σ'cdx + σ'cdy) / 2 ="
         ' Both caps apply in order, and the label shows the last one that bit. With fcd = 20 the
         ' first cap is 6, so the 12 cap only matters once fcd exceeds 40.
-        If txfcx_1 > (0.3 * nval(pr05.Text)) Then
-            txfcx_1 = (0.3 * nval(pr05.Text))
-            txfcx_2 = "                               0,3 * fcd ="
+        If sigma_cd > (0.3 * nval(pr05.Text)) Then
+            sigma_cd = (0.3 * nval(pr05.Text))
+            sigma_cd_texto = "                               0,3 * fcd ="
         End If
-        If txfcx_1 > 12 Then
-            txfcx_1 = 12 ' N / mm²
-            txfcx_2 = "                                    (≤ 12) ="
+        If sigma_cd > 12 Then
+            sigma_cd = 12 ' N / mm²
+            sigma_cd_texto = "                                    (≤ 12) ="
         End If
-        pr19.Text = txfcx_1
-        pr18.Text = txfcx_2
+        pr19.Text = sigma_cd
+        pr18.Text = sigma_cd_texto
 
         ' Design shear stress on u1, amplified by pr10.
         pr35.Text = (nval(pr10.Text) * nval(px08.Text)) / (nval(pr13.Text) * nval(pr09.Text) * 1000)
 
         pr36.Text = 0.18 / nval(px00.Text) * nval(pr11.Text) * ((100 * nval(px07.Text) / 1000) * (nval(pr04.Text))) ^ (1 / 3) + 0.1 * nval(pr19.Text)
         pr37.Text = (0.075 / nval(px00.Text)) * (nval(pr11.Text) ^ (3 / 2)) * (nval(pr04.Text) ^ (1 / 2)) + 0.1 * nval(pr19.Text)
-        Dim vue As Object
+        Dim tau_rd As Object
         ' The larger of the two resistances is used. A ratio below 1 means shear reinforcement is
         ' required.
         If nval(pr36.Text) >= nval(pr37.Text) Then
-            vue = nval(pr36.Text)
+            tau_rd = nval(pr36.Text)
         Else
-            vue = nval(pr37.Text)
+            tau_rd = nval(pr37.Text)
         End If
 
-        pr38.Text = vue / nval(pr35.Text)
+        pr38.Text = tau_rd / nval(pr35.Text)
         If nval(pr38.Text) < 1 Then
             pr39.Text = "NECESITA armadura"
         Else
@@ -350,20 +350,20 @@ Partial Public Class CPmain
 
         pr27.Text = (nval(px18.Text)) / (nval(pr25.Text) * nval(px02.Text) * 1000)
         pr28.Text = (nval(px19.Text)) / (nval(pr26.Text) * nval(px02.Text) * 1000)
-        Dim txfcx_e_1, txfcx_e_2 As Object : txfcx_e_1 = "" : txfcx_e_2 = ""
-        txfcx_e_1 = (nval(pr27.Text) + nval(pr28.Text)) / 2
-        txfcx_e_2 = "σ'cde = (σ'cdxe + σ'cdye) /2 ="
-        If txfcx_e_1 > (0.3 * nval(pr05.Text)) Then
-            txfcx_e_1 = (0.3 * nval(pr05.Text))
-            txfcx_e_2 = "                                 0,3 * fcd ="
+        Dim sigma_cde, sigma_cde_texto As Object : sigma_cde = "" : sigma_cde_texto = ""
+        sigma_cde = (nval(pr27.Text) + nval(pr28.Text)) / 2
+        sigma_cde_texto = "σ'cde = (σ'cdxe + σ'cdye) /2 ="
+        If sigma_cde > (0.3 * nval(pr05.Text)) Then
+            sigma_cde = (0.3 * nval(pr05.Text))
+            sigma_cde_texto = "                                 0,3 * fcd ="
         End If
-        If txfcx_e_1 > 12 Then
-            txfcx_e_1 = 12 ' N / mm²
-            txfcx_e_2 = "                                      (≤ 12) ="
+        If sigma_cde > 12 Then
+            sigma_cde = 12 ' N / mm²
+            sigma_cde_texto = "                                      (≤ 12) ="
         End If
 
-        pr30.Text = txfcx_e_1
-        pr29.Text = txfcx_e_2
+        pr30.Text = sigma_cde
+        pr29.Text = sigma_cde_texto
 
         ' The outer check uses px17 and the capped fck pr03, with the stress pr30 over unef.
         pr44.Text = ((0.18 / nval(px00.Text)) * nval(pr11.Text) * ((100 * nval(px17.Text)) / 1000 * nval(pr03.Text)) ^ (1 / 3) + 0.1 * nval(pr30.Text)) * nval(pr24.Text) * nval(pr09.Text) * 1000

@@ -8,34 +8,34 @@ Partial Public Class CPmain
     Private Sub Punz_calcula()
         ' Everything is declared As Object under Option Strict Off, so the arithmetic is late
         ' bound and each number is turned into text when it is assigned to a label.
-        Dim fct, fyltotal, ftdtotal, rho, razon, angulo, cotgteta, cotgtetaeff, vd1start, vd1end, vdcomp, vd, vd0, vdpar1, vdpar0, tau_sd As Object
-        Dim Rck, Rckdt, ancho, ancho1, ancho2, ancho4, cuantia, pendi, ftd, fyl, barras, cpyd0 As Object
-        Dim alambre, recor, canto, uefd1, uefd0, cortantiend, cortantiinex, cortantiinin, momentoini, momentoend, u0 As Object
-        Dim Q, Qe, psn, radicando, tlim, espacio, margen As Object
-        Dim recorrido_Cm_externo, plantamax As Object
-        Dim AsMN, u_A, theta_A, AiSC, AsS, AsAt, AsT, Vreal, Vreal2 As Object
+        Dim fct, cumple_con, diametro_asw, ramas, razon, alfa, sigma_xd, sigma_yd, gamma_tau, Fsd, gamma_v, gamma_m, gamma_v_ext, beta, cuantia_ext, tau_sd As Object
+        Dim gamma_c, gamma_s, fcd, ancho1, ancho2, ancho_max, cuantia, diametro_traccion, fyd, fyk, porcentaje_u1, theta As Object
+        Dim fck, limita_fyd, canto, u1, unef, ancho_by, ancho_bye, factor_l, ancho_bx, ancho_bxe, u0 As Object
+        Dim xi, beta_c, tau_rd, radicando, tlim, espacio, margen As Object
+        Dim recubrimiento, porcentaje_unef As Object
+        Dim Asw, cotg_theta_e, theta_e, cotg_theta, Vsu, Vcu, Vu2, Vcu_ext, Rmax As Object
 
-        alambre = nval(p_cb1.Text)
-        Rck = nval(P_tb01.Text)
+        fck = nval(p_cb1.Text)
+        gamma_c = nval(P_tb01.Text)
 
-        fyl = nval(p_cb2.Text) ' Límite elástico
-        Rckdt = nval(P_tb02.Text)
+        fyk = nval(p_cb2.Text) ' Límite elástico
+        gamma_s = nval(P_tb02.Text)
 
-        recor = 0
-        If CheckBox2.Checked = True Then recor = 1
+        limita_fyd = 0
+        If CheckBox2.Checked = True Then limita_fyd = 1
 
         canto = nval(P_tb03.Text) 'Espesor de la losa
         If canto < 0 Then canto = 0
-        recorrido_Cm_externo = nval(P_tb04.Text)
+        recubrimiento = nval(P_tb04.Text)
 
 
-        pendi = nval(p_cb3.Text)
+        diametro_traccion = nval(p_cb3.Text)
 
-        barras = nval(P_tb05.Text)
-        If barras > 100 Then
-            barras = 100
+        porcentaje_u1 = nval(P_tb05.Text)
+        If porcentaje_u1 > 100 Then
+            porcentaje_u1 = 100
         End If
-        If barras < 0 Then barras = 0
+        If porcentaje_u1 < 0 Then porcentaje_u1 = 0
 
 
         '/********************************************************************/
@@ -51,26 +51,26 @@ Partial Public Class CPmain
 
         cuantia = nval(P_tb08.Text)
 
-        vd1end = nval(P_tb10.Text)
+        Fsd = nval(P_tb10.Text)
 
-        fyltotal = nval(Label190.Text)
+        cumple_con = nval(Label190.Text)
 
 
-        ftdtotal = nval(ComboBox1.Text)
+        diametro_asw = nval(ComboBox1.Text)
 
-        rho = nval(TextBox2.Text)
+        ramas = nval(TextBox2.Text)
 
         s = nval(TextBox3.Text)
 
         p = nval(TextBox10.Text)
 
-        angulo = nval(TextBox4.Text)
+        alfa = nval(TextBox4.Text)
 
-        cpyd0 = nval(TextBox8.Text)
+        theta = nval(TextBox8.Text)
 
-        cotgteta = nval(TextBox5.Text)
+        sigma_xd = nval(TextBox5.Text)
 
-        cotgtetaeff = nval(TextBox9.Text)
+        sigma_yd = nval(TextBox9.Text)
 
 
         esq = 0
@@ -78,53 +78,53 @@ Partial Public Class CPmain
 
         t = nval(TextBox1.Text)
 
-        plantamax = nval(TextBox6.Text)
-        If plantamax > 100 Then
-            plantamax = 100
+        porcentaje_unef = nval(TextBox6.Text)
+        If porcentaje_unef > 100 Then
+            porcentaje_unef = 100
         End If
-        If plantamax < 0 Then plantamax = 0
+        If porcentaje_unef < 0 Then porcentaje_unef = 0
 
-        vdpar0 = nval(TextBox7.Text)
+        cuantia_ext = nval(TextBox7.Text)
 
 
         '/********************************************************************/
         '/*SECUENCIA DE CÁLCULO         */
         '/********************************************************************/
 
-        ancho = alambre / Rck
+        fcd = fck / gamma_c
 
 
-        Label39.Text = ancho
+        Label39.Text = fcd
 
-        fct = 0.3 * alambre ^ (2 / 3)
+        fct = 0.3 * fck ^ (2 / 3)
 
 
         Label128.Text = fct
 
-        ftd = fyl / Rckdt
-        Label42.Text = ftd
-        If ftd > 400 And recor = 1 Then
-            ftd = 400
-            Label42.Text = ftd
+        fyd = fyk / gamma_s
+        Label42.Text = fyd
+        If fyd > 400 And limita_fyd = 1 Then
+            fyd = 400
+            Label42.Text = fyd
         End If
 
-        ' The cover and pendi are divided by 1000, so they are taken in thousandths of the unit of
-        ' canto.
-        d = canto - recorrido_Cm_externo / 1000 - pendi / 1000 'Canto útil
+        ' The cover and the bar diameter are divided by 1000, so they are taken in thousandths of
+        ' the unit of canto.
+        d = canto - recubrimiento / 1000 - diametro_traccion / 1000 'Canto útil
 
         If d < 0 Then d = 0
         Label48.Text = d
 
         ' 3d caps the support widths b' and h'. Only the corner and edge perimeters use these
         ' capped widths.
-        ancho4 = 3 * d
-        Label64.Text = ancho4
+        ancho_max = 3 * d
+        Label64.Text = ancho_max
 
 
         ancho1 = b
         ancho2 = h
-        If ancho1 > ancho4 Then ancho1 = ancho4 'ancho efectivo
-        If ancho2 > ancho4 Then ancho2 = ancho4
+        If ancho1 > ancho_max Then ancho1 = ancho_max 'ancho efectivo
+        If ancho2 > ancho_max Then ancho2 = ancho_max
         Label59.Text = ancho1
         Label60.Text = ancho2
 
@@ -142,34 +142,34 @@ Partial Public Class CPmain
 
 
         espacio = "  "
-        cortantiinin = 2
+        factor_l = 2
         ' CheckBox1 unchecked gives a factor of √2, checked gives 2. The label text in razon must
-        ' stay in step with cortantiinin.
+        ' stay in step with factor_l.
         If esq = 0 Then
             razon = "√2"
-            cortantiinin = 1.4142135623730951
+            factor_l = 1.4142135623730951
             Label161.Text = "_"
             espacio = ""
         End If
 
-        ' SelectedIndex 0 and 1 both take the interior formulas. Index 1 only raises vdpar1 to
+        ' SelectedIndex 0 and 1 both take the interior formulas. Index 1 only raises beta to
         ' 1.15.
         If pos < 2 Then
             Label36.Text = "     u1 = 2 * [(π * 2 * d) + b + h] ="
 
 
-            uefd1 = 2 * (pi * 2 * d + b + h)
-            vdpar1 = 1.0
+            u1 = 2 * (pi * 2 * d + b + h)
+            beta = 1.0
 
             Label152.Text = espacio + "unef = 2b + 2h + 4l *" + razon + " ="
-            uefd0 = 2 * b + 2 * h + 4 * l * cortantiinin
+            unef = 2 * b + 2 * h + 4 * l * factor_l
 
-            If p_cb4.SelectedIndex = 1 Then vdpar1 = 1.15
-            cortantiend = 6 * d + h
-            momentoini = 6 * d + b
+            If p_cb4.SelectedIndex = 1 Then beta = 1.15
+            ancho_by = 6 * d + h
+            ancho_bx = 6 * d + b
 
-            cortantiinex = 2 * l + h
-            momentoend = 2 * l + b
+            ancho_bye = 2 * l + h
+            ancho_bxe = 2 * l + b
 
             u0 = 2 * (b + h)
 
@@ -179,17 +179,17 @@ Partial Public Class CPmain
                 Label36.Text = "          u1 = [(π * 2 * d) + b' + h] ="
 
 
-                uefd1 = Val(pi * 2 * d + ancho1 + h)
-                vdpar1 = 1.4
-                cortantiend = 6 * d + h
-                momentoini = 3 * d + b
+                u1 = Val(pi * 2 * d + ancho1 + h)
+                beta = 1.4
+                ancho_by = 6 * d + h
+                ancho_bx = 3 * d + b
 
-                cortantiinex = 2 * l + h
-                momentoend = l + b
+                ancho_bye = 2 * l + h
+                ancho_bxe = l + b
 
 
                 Label152.Text = espacio + "   unef = 2b + h + 2l *" + razon + " ="
-                uefd0 = 2 * b + h + 2 * l * cortantiinin
+                unef = 2 * b + h + 2 * l * factor_l
 
                 u0 = h + 2 * b
 
@@ -209,17 +209,17 @@ Partial Public Class CPmain
                 Label36.Text = "u1 = 0.5 * [(π * 2 * d) + b' + h'] ="
 
 
-                uefd1 = Val(0.5 * (pi * 2 * d + ancho1 + ancho2))
-                vdpar1 = 1.5
-                cortantiend = 3 * d + h
-                momentoini = 3 * d + b
+                u1 = Val(0.5 * (pi * 2 * d + ancho1 + ancho2))
+                beta = 1.5
+                ancho_by = 3 * d + h
+                ancho_bx = 3 * d + b
 
-                cortantiinex = l + h
-                momentoend = l + b
+                ancho_bye = l + h
+                ancho_bxe = l + b
 
 
                 Label152.Text = espacio + "        unef = b + h + l *" + razon + " ="
-                uefd0 = b + h + l * cortantiinin
+                unef = b + h + l * factor_l
 
 
                 razon = "u0 = "
@@ -258,44 +258,43 @@ Partial Public Class CPmain
         End If
 
 
-        ' The perimeters are scaled by the percentages read above. barras and plantamax are capped
-        ' at 100 there.
-        uefd1 = uefd1 * barras / 100
-        uefd0 = uefd0 * plantamax / 100
+        ' The perimeters are scaled by the percentages read above, which are capped at 100 there.
+        u1 = u1 * porcentaje_u1 / 100
+        unef = unef * porcentaje_unef / 100
 
 
-        Label35.Text = vdpar1
-        Label53.Text = uefd1
-        Label160.Text = uefd0
+        Label35.Text = beta
+        Label53.Text = u1
+        Label160.Text = unef
 
 
-        Label45.Text = cortantiend
-        Label46.Text = momentoini
-        Label55.Text = cortantiinex
-        Label38.Text = momentoend
+        Label45.Text = ancho_by
+        Label46.Text = ancho_bx
+        Label55.Text = ancho_bye
+        Label38.Text = ancho_bxe
         Label177.Text = u0
 
 
         'PASO 2
 
-        Q = 1 + (0.2 / d) ^ 0.5
-        Label52.Text = Q
+        xi = 1 + (0.2 / d) ^ 0.5
+        Label52.Text = xi
         'PASO 3
-        tau_sd = vdpar1 * vd1end / (1000 * uefd1 * d)
+        tau_sd = beta * Fsd / (1000 * u1 * d)
 
 
         Label80.Text = tau_sd
 
 
-        psn = 0.12 * Q * (cuantia * alambre / 10) ^ (1 / 3)
+        tau_rd = 0.12 * xi * (cuantia * fck / 10) ^ (1 / 3)
 
-        Label84.Text = psn
+        Label84.Text = tau_rd
 
 
         ' A ratio of 1 or more means the strength without reinforcement already covers tau_sd.
-        vd1start = psn / tau_sd
-        Label87.Text = vd1start
-        If vd1start < 1 Then
+        gamma_tau = tau_rd / tau_sd
+        Label87.Text = gamma_tau
+        If gamma_tau < 1 Then
             Label86.Text = "NECESITA armadura"
         Else
             Label86.Text = "No necesita armadura"
@@ -304,44 +303,44 @@ Partial Public Class CPmain
         '/*****************************************************************************/
         '/*    CÁLCULO ARMADURAS NECESARIAS EN EL RADIO DE UN PUNZONADO                             */
         '/*****************************************************************************/
-        AsMN = (ftdtotal / 20) ^ 2 * pi * rho
-        Label119.Text = AsMN
+        Asw = (diametro_asw / 20) ^ 2 * pi * ramas
+        Label119.Text = Asw
 
 
-        radicando = fct ^ 2 - fct * (cotgteta + cotgtetaeff) + cotgteta * cotgtetaeff
+        radicando = fct ^ 2 - fct * (sigma_xd + sigma_yd) + sigma_xd * sigma_yd
         ' A negative radicand is set to 0 so that ^0.5 stays real.
         If radicando < 0 Then radicando = 0
-        u_A = radicando ^ 0.5 / (fct - cotgtetaeff)
+        cotg_theta_e = radicando ^ 0.5 / (fct - sigma_yd)
 
-        ' The cotangents are kept between 0.5 and 2, the same range that AiSC is held to below.
-        If u_A < 1 / 2 Then u_A = 1 / 2
-        If u_A > 2 Then u_A = 2
+        ' The cotangents are kept between 0.5 and 2, the same range that cotg_theta is held to below.
+        If cotg_theta_e < 1 / 2 Then cotg_theta_e = 1 / 2
+        If cotg_theta_e > 2 Then cotg_theta_e = 2
 
 
-        Label130.Text = u_A
+        Label130.Text = cotg_theta_e
 
         ' Atan returns radians, so the result is converted to degrees for the label.
-        theta_A = Math.Atan(u_A) * 180 / pi
-        Label132.Text = theta_A
+        theta_e = Math.Atan(cotg_theta_e) * 180 / pi
+        Label132.Text = theta_e
 
-        AiSC = 1 / Math.Tan(cpyd0 * pi / 180)
+        cotg_theta = 1 / Math.Tan(theta * pi / 180)
 
-        If AiSC < 1 / 2 Then AiSC = 1 / 2
-        If AiSC > 2 Then AiSC = 2
+        If cotg_theta < 1 / 2 Then cotg_theta = 1 / 2
+        If cotg_theta > 2 Then cotg_theta = 2
 
 
-        Label140.Text = AiSC
+        Label140.Text = cotg_theta
 
-        ' The two branches use different formulas for Qe. The label texts must match the branch
+        ' The two branches use different formulas for beta_c. The label texts must match the branch
         ' that is taken.
-        If AiSC <= u_A Then
+        If cotg_theta <= cotg_theta_e Then
 
 
             Label134.Text = "2 * cotg θ -1"
             Label125.Text = "2 * cotg θe - 1"
 
 
-            Qe = (2 * AiSC - 1) / (2 * u_A - 1)
+            beta_c = (2 * cotg_theta - 1) / (2 * cotg_theta_e - 1)
         Else
 
 
@@ -349,51 +348,51 @@ Partial Public Class CPmain
             Label125.Text = "cotg θe - 2"
 
 
-            Qe = (AiSC - 2) / (u_A - 2)
+            beta_c = (cotg_theta - 2) / (cotg_theta_e - 2)
         End If
 
 
-        Label137.Text = Qe
+        Label137.Text = beta_c
 
         ' The angles are given in degrees and converted to radians here.
-        AsS = 0.9 * d * Math.Sin(angulo * pi / 180) * (AiSC + 1 / Math.Tan(angulo * pi / 180)) * AsMN / s * ftd * 10
-        Label97.Text = AsS
+        Vsu = 0.9 * d * Math.Sin(alfa * pi / 180) * (cotg_theta + 1 / Math.Tan(alfa * pi / 180)) * Asw / s * fyd * 10
+        Label97.Text = Vsu
 
-        AsAt = 0.1 * Q * ((0.1 * cuantia * alambre) ^ (1 / 3) - 0.15 * cotgteta) * uefd1 * d * Qe * 1000
-        Label94.Text = AsAt
+        Vcu = 0.1 * xi * ((0.1 * cuantia * fck) ^ (1 / 3) - 0.15 * sigma_xd) * u1 * d * beta_c * 1000
+        Label94.Text = Vcu
 
-        AsT = AsAt + AsS
-        Label99.Text = AsT
+        Vu2 = Vcu + Vsu
+        Label99.Text = Vu2
 
-        vdcomp = AsT / (vdpar1 * vd1end)
-        Label145.Text = vdcomp
+        gamma_v = Vu2 / (beta * Fsd)
+        Label145.Text = gamma_v
 
-        If vdcomp < 1 Then
+        If gamma_v < 1 Then
             Label146.Text = "NO cumple"
         Else
             Label146.Text = "Cumple"
         End If
 
-        Vreal = 0.12 * Q * (0.1 * vdpar0 * alambre) ^ (1 / 3) * uefd0 * d * 1000
+        Vcu_ext = 0.12 * xi * (0.1 * cuantia_ext * fck) ^ (1 / 3) * unef * d * 1000
 
-        Label164.Text = Vreal
-        vd0 = Vreal / vd1end
-        Label166.Text = vd0
+        Label164.Text = Vcu_ext
+        gamma_v_ext = Vcu_ext / Fsd
+        Label166.Text = gamma_v_ext
 
-        If vd0 > 1 Then
+        If gamma_v_ext > 1 Then
             Label167.Text = "Cumple"
         Else
             Label167.Text = "NO cumple"
         End If
 
-        Vreal2 = 0.3 * ancho * u0 * d * 1000
+        Rmax = 0.3 * fcd * u0 * d * 1000
 
-        Label171.Text = Vreal2
+        Label171.Text = Rmax
 
-        vd = Vreal2 / (vdpar1 * vd1end)
-        Label175.Text = vd
+        gamma_m = Rmax / (beta * Fsd)
+        Label175.Text = gamma_m
 
-        If vd > 1 Then
+        If gamma_m > 1 Then
             Label174.Text = "Cumple"
         Else
             Label174.Text = "NO cumple"
@@ -416,20 +415,20 @@ Partial Public Class CPmain
             Label153.Text = "Correcta"
         End If
 
-        ' The value shown is the smallest of AsT/vdpar1, Vreal and Vreal2/vdpar1.
-        fyltotal = AsT / vdpar1
+        ' The value shown is the smallest of Vu2/beta, Vcu_ext and Rmax/beta.
+        cumple_con = Vu2 / beta
 
 
-        If fyltotal > Vreal Then
-            fyltotal = Vreal
+        If cumple_con > Vcu_ext Then
+            cumple_con = Vcu_ext
         End If
 
 
-        If fyltotal > Vreal2 / vdpar1 Then
-            fyltotal = Vreal2 / vdpar1
+        If cumple_con > Rmax / beta Then
+            cumple_con = Rmax / beta
         End If
 
-        Label190.Text = fyltotal
+        Label190.Text = cumple_con
     End Sub
 	
 
