@@ -39,130 +39,130 @@ Partial Public Class CPmain
             Im.Dispose()
             'Etiquetas:
             For m = 0 To 2 'tipo leyenda de labels
-                e.Graphics.DrawString(pl(CInt(m)).Text, _
-                    New Font(pl(CInt(m)).Font.Name, _
-                    CSng(ppl(CInt(m), 4) * ke),
-                    pl(CInt(m)).Font.Style),
+                e.Graphics.DrawString(pl(m).Text, _
+                    New Font(pl(m).Font.Name, _
+                    ppl(m, 4) * ke,
+                    pl(m).Font.Style),
                     Brushes.Black, _
-                    CSng((o + ppl(CInt(m), 0)) * ke), _
-                    CSng((q + ppl(CInt(m), 1)) * ke), _
+                    (o + ppl(m, 0)) * ke, _
+                    (q + ppl(m, 1)) * ke, _
                     New StringFormat)
             Next m
             For m = 0 To 1 'tipo cuenta en combo
-                e.Graphics.DrawString(pc(CInt(m)).Text, _
-                    New Font(pc(CInt(m)).Font.Name, _
-                    CSng(ppc(CInt(m), 4) * ke * 1.2),
-                    pc(CInt(m)).Font.Style),
+                e.Graphics.DrawString(pc(m).Text, _
+                    New Font(pc(m).Font.Name, _
+                    ppc(m, 4) * ke * 1.2,
+                    pc(m).Font.Style),
                     Brushes.Black, _
-                    CSng((o + ppc(CInt(m), 0)) * ke), _
-                    CSng((q + ppc(CInt(m), 1)) * ke), _
+                    (o + ppc(m, 0)) * ke, _
+                    (q + ppc(m, 1)) * ke, _
                     New StringFormat)
             Next m
             ' Each group caption is drawn first. Its members use coordinates relative to the
             ' group, so the group's stored x and y are added to theirs.
             For r = 0 To (totpg - 1)
-                e.Graphics.DrawString(pg(CInt(r)).Text, _
-                    New Font(pg(CInt(r)).Font.Name, _
-                    CSng(ppg(CInt(r), 4) * ke),
-                    pg(CInt(r)).Font.Style),
+                e.Graphics.DrawString(pg(r).Text, _
+                    New Font(pg(r).Font.Name, _
+                    ppg(r, 4) * ke,
+                    pg(r).Font.Style),
                     Brushes.Black, _
-                    CSng((o + ppg(CInt(r), 0)) * ke), _
-                    CSng((q + ppg(CInt(r), 1)) * ke), _
+                    (o + ppg(r, 0)) * ke, _
+                    (q + ppg(r, 1)) * ke, _
                     fstr)
                 ' The totals set the loop bounds, so a count of 0 prints nothing of that kind.
                 For m = 0 To (totpl - 1) 'si lbl pertenece a pg(r)
-                    If pg(CInt(r)).Contains(pl(CInt(m))) Then
+                    If pg(r).Contains(pl(m)) Then
                         e.Graphics.DrawString( _
-                            pl(CInt(m)).Text, _
+                            pl(m).Text, _
                             New Font( _
-                            pl(CInt(m)).Font.Name, _
-                            CSng(ppl(CInt(m), 4) * ke), _
-                            pl(CInt(m)).Font.Style), _
+                            pl(m).Font.Name, _
+                            ppl(m, 4) * ke, _
+                            pl(m).Font.Style), _
                             Brushes.Black, _
-                            CSng((o + ppl(CInt(m), 0) + _
-                            ppg(CInt(r), 0)) * ke), _
-                            CSng((q + ppl(CInt(m), 1) + _
-                            ppg(CInt(r), 1)) * ke), _
+                            (o + ppl(m, 0) + _
+                            ppg(r, 0)) * ke, _
+                            (q + ppl(m, 1) + _
+                            ppg(r, 1)) * ke, _
                             New StringFormat)
                     End If
                 Next m
                 For m = 0 To (totpr - 1) 'si radiocontrol pertenece a pg(r)
-                    If pg(CInt(r)).Contains(pr(CInt(m))) Then
+                    If pg(r).Contains(pr(m)) Then
                         Dim pr2 As String
                         ' When nval of the text is nonzero, only its first 8 characters are
                         ' printed; shorter text prints whole.
-                        If nval(pr(CInt(m)).Text) <> 0 Then
-                            pr2 = Mid(pr(CInt(m)).Text, 1, 8)
+                        If nval(pr(m).Text) <> 0 Then
+                            pr2 = Mid(pr(m).Text, 1, 8)
                         Else
-                            pr2 = pr(CInt(m)).Text
+                            pr2 = pr(m).Text
                         End If
                         e.Graphics.DrawString( _
                             pr2, _
                             New Font( _
-                            pr(CInt(m)).Font.Name, _
-                            CSng(ppr(CInt(m), 4) * ke), _
-                            pr(CInt(m)).Font.Style), _
+                            pr(m).Font.Name, _
+                            ppr(m, 4) * ke, _
+                            pr(m).Font.Style), _
                             Brushes.Black, _
-                            CSng((o + ppr(CInt(m), 0) + _
-                            ppg(CInt(r), 0)) * ke), _
-                            CSng((q + ppr(CInt(m), 1) + _
-                            ppg(CInt(r), 1)) * ke), _
+                            (o + ppr(m, 0) + _
+                            ppg(r, 0)) * ke, _
+                            (q + ppr(m, 1) + _
+                            ppg(r, 1)) * ke, _
                             New StringFormat)
                     End If
                 Next m
                 For m = 0 To (totpc - 1) 'si combo pertenece a pg(r)
-                    If pg(CInt(r)).Contains(pc(CInt(m))) Then
+                    If pg(r).Contains(pc(m)) Then
                         e.Graphics.DrawString( _
-                            pc(CInt(m)).Text, _
+                            pc(m).Text, _
                             New Font( _
-                            pc(CInt(m)).Font.Name, _
-                            CSng(ppc(CInt(m), 4) * ke), _
-                            pc(CInt(m)).Font.Style), _
+                            pc(m).Font.Name, _
+                            ppc(m, 4) * ke, _
+                            pc(m).Font.Style), _
                             Brushes.Black, _
-                            CSng((o + ppc(CInt(m), 0) + _
-                            ppg(CInt(r), 0)) * ke), _
-                            CSng((q + ppc(CInt(m), 1) + _
-                            ppg(CInt(r), 1) + 4) * ke), _
+                            (o + ppc(m, 0) + _
+                            ppg(r, 0)) * ke, _
+                            (q + ppc(m, 1) + _
+                            ppg(r, 1) + 4) * ke, _
                             New StringFormat)
                     End If
                 Next m
                 For m = 0 To (totpx - 1) 'si tbox pertenece a pg(r)
-                    If pg(CInt(r)).Contains(px(CInt(m))) Then
+                    If pg(r).Contains(px(m)) Then
                         e.Graphics.DrawString( _
-                            px(CInt(m)).Text, _
+                            px(m).Text, _
                             New Font( _
-                            px(CInt(m)).Font.Name, _
-                            CSng(ppx(CInt(m), 4) * ke), _
-                            px(CInt(m)).Font.Style), _
+                            px(m).Font.Name, _
+                            ppx(m, 4) * ke, _
+                            px(m).Font.Style), _
                             Brushes.Black, _
-                            CSng((o + ppx(CInt(m), 0) + _
-                            ppg(CInt(r), 0)) * ke), _
-                            CSng((q + ppx(CInt(m), 1) + _
-                            ppg(CInt(r), 1) + 4) * ke), _
+                            (o + ppx(m, 0) + _
+                            ppg(r, 0)) * ke, _
+                            (q + ppx(m, 1) + _
+                            ppg(r, 1) + 4) * ke, _
                             New StringFormat)
                     End If
                 Next m
                 For m = 0 To (totph - 1) 'si chkbox pertenece a pg(r)
-                    If pg(CInt(r)).Contains(ph(CInt(m))) Then
-                        ccad = ph(CInt(m)).Text
+                    If pg(r).Contains(ph(m)) Then
+                        ccad = ph(m).Text
                         ' The box itself is not drawn, so its state is printed as " Si" or " No"
                         ' after the caption.
-                        If ph(CInt(m)).Checked = True Then
+                        If ph(m).Checked = True Then
                             ccad = ccad + " Si"
                         Else
                             ccad = ccad + " No"
                         End If
                         e.Graphics.DrawString( _
-                            CStr(ccad), _
+                            ccad, _
                             New Font( _
-                            ph(CInt(m)).Font.Name, _
-                            CSng(pph(CInt(m), 4) * ke), _
-                            ph(CInt(m)).Font.Style), _
+                            ph(m).Font.Name, _
+                            pph(m, 4) * ke, _
+                            ph(m).Font.Style), _
                             Brushes.Black, _
-                            CSng((o + pph(CInt(m), 0) + _
-                            ppg(CInt(r), 0)) * ke), _
-                            CSng((q + pph(CInt(m), 1) + _
-                            ppg(CInt(r), 1) + 4) * ke), _
+                            (o + pph(m, 0) + _
+                            ppg(r, 0)) * ke, _
+                            (q + pph(m, 1) + _
+                            ppg(r, 1) + 4) * ke, _
                             New StringFormat)
                     End If
                 Next m
@@ -177,57 +177,57 @@ Partial Public Class CPmain
                 ' The first PictureBox-type entry in p2c, which need not be P2_Dib itself, sets
                 ' where the snapshot goes. If none is found, f2pc and g2pc stay 0 and the image
                 ' lands at the page origin.
-                If p2c(CInt(r)).GetType Is P2_Dib.GetType Then
-                    f2pc = Int((o + p2pc(0, CInt(r))) * ke)
-                    g2pc = Int((q + p2pc(1, CInt(r))) * ke)
+                If p2c(r).GetType Is P2_Dib.GetType Then
+                    f2pc = Int((o + p2pc(0, r)) * ke)
+                    g2pc = Int((q + p2pc(1, r)) * ke)
                     ' Setting the loop variable to totp2c makes Next step past the limit, so only
                     ' the first match is used.
                     r = totp2c
                 End If
             Next r
-            k2pc = CInt(P2_Dib.Width * ke)
-            Dim k2pc2 As Integer = CInt(P2_Dib.Height * ke)
+            k2pc = (P2_Dib.Width * ke)
+            Dim k2pc2 As Integer = (P2_Dib.Height * ke)
             e.Graphics.DrawImage(Im, f2pc, g2pc, k2pc, k2pc2)
             Im.Dispose()
             For r = 0 To (totp2c - 1)
                 ' Only controls placed directly on Punz98 are drawn at their own stored position;
                 ' p2c1 and p2c2 get fonts 1.2 times larger.
-                If p2c(CInt(r)).Parent.Name = Punz98.Name Then
+                If p2c(r).Parent.Name = Punz98.Name Then
                     Dim y As Object
-                    If p2c(CInt(r)).Name = p2c1.Name _
-                        Or p2c(CInt(r)).Name = p2c2.Name Then
+                    If p2c(r).Name = p2c1.Name _
+                        Or p2c(r).Name = p2c2.Name Then
                         y = 1.2
                     Else
                         y = 1
                     End If
-                    Dim txa As Object = p2c(CInt(r)).Text
+                    Dim txa As Object = p2c(r).Text
                     ' These three controls print an empty string instead of their text.
-                    If p2c(CInt(r)).Name = ComboBox2.Name _
-                        Or p2c(CInt(r)).Name = TextBox11.Name _
-                        Or p2c(CInt(r)).Name = TextBox12.Name Then 'caso de control sin texto
+                    If p2c(r).Name = ComboBox2.Name _
+                        Or p2c(r).Name = TextBox11.Name _
+                        Or p2c(r).Name = TextBox12.Name Then 'caso de control sin texto
                         txa = ""
                     End If
                     e.Graphics.DrawString( _
-                    CStr(txa), _
+                    txa, _
                     New Font( _
-                    p2c(CInt(r)).Font.Name, _
-                    CSng(p2pc(4, CInt(r)) * ke * y), _
-                    p2c(CInt(r)).Font.Style), _
+                    p2c(r).Font.Name, _
+                    p2pc(4, r) * ke * y, _
+                    p2c(r).Font.Style), _
                     Brushes.Black, _
-                    CSng((o + p2pc(0, CInt(r))) * ke), _
-                    CSng((q + p2pc(1, CInt(r))) * ke), _
+                    (o + p2pc(0, r)) * ke, _
+                    (q + p2pc(1, r)) * ke, _
                     fstr)
                 End If
 
                 ' Members of a group box are offset by the group's stored position. TextBox and
                 ' ComboBox types are shifted 4 units down, and buttons print nothing.
-                If p2c(CInt(r)).GetType Is GroupBox1.GetType Then
+                If p2c(r).GetType Is GroupBox1.GetType Then
                     For m = 0 To (totp2c - 1)
                         'use tabla 3 para agrupa usando Contains
-                        If p2c(CInt(r)).Contains(p2c(CInt(m))) Then
+                        If p2c(r).Contains(p2c(m)) Then
                             Dim y3
-                            If p2c(CInt(m)).GetType Is P_tb01.GetType _
-                                Or p2c(CInt(m)).GetType Is p2c1.GetType Then
+                            If p2c(m).GetType Is P_tb01.GetType _
+                                Or p2c(m).GetType Is p2c1.GetType Then
                                 y3 = 4
                             Else
                                 y3 = 0
@@ -235,33 +235,33 @@ Partial Public Class CPmain
                             Dim txa As Object
                             ' As in the first tab, a nonzero nval result cuts the text to 8
                             ' characters before any Si/No suffix is added.
-                            If nval(p2c(CInt(m)).Text) <> 0 Then
-                                txa = Mid(CStr(p2c(CInt(m)).Text), 1, 8)
+                            If nval(p2c(m).Text) <> 0 Then
+                                txa = Mid(p2c(m).Text, 1, 8)
                             Else
-                                txa = p2c(CInt(m)).Text
+                                txa = p2c(m).Text
                             End If
-                            If p2c(CInt(m)).GetType Is Button2.GetType Then
+                            If p2c(m).GetType Is Button2.GetType Then
                                 txa = "" 'caso de control sin texto
                             End If
-                            If p2c(CInt(m)).GetType Is CheckBox2.GetType Then
-                                Dim cbo As CheckBox = CType(p2c(CInt(m)), CheckBox)
+                            If p2c(m).GetType Is CheckBox2.GetType Then
+                                Dim cbo As CheckBox = CType(p2c(m), CheckBox)
                                 If cbo.Checked = True Then
-                                    txa = CStr(txa) + " Si"
+                                    txa = txa + " Si"
                                 Else
-                                    txa = CStr(txa) + " No"
+                                    txa = txa + " No"
                                 End If
                             End If
                             e.Graphics.DrawString( _
-                                    CStr(txa), _
+                                    txa, _
                                     New Font( _
-                                        p2c(CInt(m)).Font.Name, _
-                                        CSng(p2pc(4, CInt(m)) * ke), _
-                                        p2c(CInt(m)).Font.Style), _
+                                        p2c(m).Font.Name, _
+                                        p2pc(4, m) * ke, _
+                                        p2c(m).Font.Style), _
                                     Brushes.Black, _
-                                    CSng((o + p2pc(0, CInt(m)) + _
-                                    p2pc(0, CInt(r))) * ke), _
-                                    CSng((q + p2pc(1, CInt(m)) + _
-                                    p2pc(1, CInt(r)) + y3) * ke), _
+                                    (o + p2pc(0, m) + _
+                                    p2pc(0, r)) * ke, _
+                                    (q + p2pc(1, m) + _
+                                    p2pc(1, r) + y3) * ke, _
                                     New StringFormat)
                         End If
                     Next m
