@@ -1,7 +1,7 @@
 Partial Public Class CPmain
     Inherits System.Windows.Forms.Form
 
-    Dim temp As Object
+    Dim solapa_origen As Object
 
     Friend WithEvents Cuantías As System.Windows.Forms.TabPage
     Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
@@ -22,7 +22,7 @@ Partial Public Class CPmain
     ''' previous screen into the amount fields.
     ''' </summary>
     Private Sub pb00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb00.Click
-        temp = "p08"
+        solapa_origen = "p08"
         cb00.Visible = True
         cb01.Visible = True
         Label71.Visible = True
@@ -42,7 +42,7 @@ Partial Public Class CPmain
     ''' Same steps as pb00_Click but shows cb02, cb03 and Label72, so keep both handlers in step.
     ''' </summary>
     Private Sub pb01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb01.Click
-        temp = "p08"
+        solapa_origen = "p08"
         cb02.Visible = True
         cb03.Visible = True
         Label72.Visible = True

@@ -27,7 +27,7 @@ Partial Public Class CPmain
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        temp = "p98"
+        solapa_origen = "p98"
         cb00.Visible = True
         cb01.Visible = True
         Label71.Visible = True
@@ -46,7 +46,7 @@ Partial Public Class CPmain
         TextBox22.Text = nval(Label45.Text)
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        temp = "p98"
+        solapa_origen = "p98"
         cb02.Visible = True
         cb03.Visible = True
         Label72.Visible = True
@@ -137,7 +137,7 @@ Partial Public Class CPmain
     End Sub
 
     Private Sub ImprimirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirToolStripMenuItem.Click
-        pb04_Click(sender, e)
+        fb02_Click(sender, e)
     End Sub
 
     ''' <summary>

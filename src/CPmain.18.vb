@@ -191,9 +191,9 @@ Partial Public Class CPmain
         cb01.Visible = False
         Label71.Visible = False
         nEnciendeSolapas()
-        ' A temp value of "p08" sends the result to the Punz08 tab. Any other value, including an
+        ' A solapa_origen of "p08" sends the result to the Punz08 tab. Any other value, including an
         ' empty one, goes to Punz98.
-        If temp = "p08" Then
+        If solapa_origen = "p08" Then
             f_t00.SelectedTab = Punz08
             ' The tab receives the zone ratio text shown in Label234, not a recalculated value.
             ' C_Calcula must have run first, or stale text is passed.
@@ -210,7 +210,7 @@ Partial Public Class CPmain
         cb03.Visible = False
         Label72.Visible = False
         nEnciendeSolapas()
-        If temp = "p08" Then
+        If solapa_origen = "p08" Then
             f_t00.SelectedTab = Punz08
             ' Label346 holds the total ratio. This handler passes it to the field that matches the
             ' chosen tab.
@@ -234,7 +234,7 @@ Partial Public Class CPmain
         Label71.Visible = False
         Label72.Visible = False
         nEnciendeSolapas()
-        If temp = "p08" Then
+        If solapa_origen = "p08" Then
             f_t00.SelectedTab = Punz08
         Else
             f_t00.SelectedTab = Punz98

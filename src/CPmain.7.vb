@@ -145,7 +145,7 @@ Partial Public Class CPmain
         a_reglee(f_t00.SelectedIndex, 2, a_proyelem(0).Text, a_proyelem(1).Text)
         a_reg_a_sol()
     End Sub
-    Private Sub pb04_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fb02.Click
+    Private Sub fb02_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fb02.Click
         CPimprimir.ShowDialog()
     End Sub
 End Class
