@@ -20,8 +20,8 @@ Partial Public Class CPmain
     Dim s As Object
     Dim t As Object
     ''' <summary>
-    ''' GDI+ y grows downward, so offsets subtracted from oy lie above the frame and added ones lie
-    ''' below it.
+    ''' GDI+ y grows downward, so offsets subtracted from oy lie above the column and added ones
+    ''' lie below it.
     ''' </summary>
     Private Sub P2_Dib_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
         'PARA LA PRIMERA EJECUCIÓN DE P2_DIb_Paint()
@@ -29,7 +29,7 @@ Partial Public Class CPmain
         Static n = 0
         ox = nval(TextBox11.Text) : oy = nval(TextBox12.Text)
         'if es : esc es un multiplicador para pasar el dibujo a otra escala de tamaño
-        'el tamaño nominal del bastidor representa a la escala nominal=1
+        'el tamaño nominal del dibujo representa a la escala nominal=1
         n += 1
         ' Example: a scale of 2 with fesc = 1.5 draws one unit as 3 pixels.
         esc = nval(ComboBox2.Text) * fesc 'multiplicador para pasar el dibujo a otra escala de tamaño
@@ -40,24 +40,22 @@ Partial Public Class CPmain
         ' Every paint starts from a blank surface; without this, earlier sketches would stay
         ' visible under the new one.
         g.Clear(Color.White)
-        'if : rect() : dibuja el rectángulo sobre el que se carga (Considerado como "infinito" media dimensión inferior al máximo ancho, desde el centro de la carga)
+        'Dibujo del pilar
         Dim xc, yc, wc, hc As Single, p1 As Pen
         xc = ox : yc = oy : wc = nval(P_tb06.Text) * esc : hc = nval(P_tb07.Text) * esc
         g.DrawRectangle(Pens.Black, xc, yc, wc, hc)
         '____________________________________________FIN______________________________________________________
 
-        'if : suelos : los suelos bajo el cimiento del bastidor
-        'suelo día
+        'Borde de la losa en fachada y en esquina
         xc = ox - 1000 * esc : yc = oy - 1000 * esc : wc = 1000 * esc : hc = 2000 * esc
-        ' Indices 2 and 3 fill the soil left of the origin; only index 3 also fills the block
-        ' above the frame.
+        ' Indices 2 and 3 fill the slab edge left of the origin; only index 3 also fills the block
+        ' above the column.
         If p_cb4.SelectedIndex > 1 Then g.FillRectangle(Brushes.DarkGray, xc, yc, wc, hc)
-        'suelo oscuro
         xc = ox : yc = oy - 1000 * esc : wc = 1000 * esc : hc = 1000 * esc
         If p_cb4.SelectedIndex = 3 Then g.FillRectangle(Brushes.DarkGray, xc, yc, wc, hc)
         '____________________________________________FIN______________________________________________________
 
-        'PRIMER CIMIENTO : bastidor1: dibuja el 1er. cimiento del bastidor
+        'Perímetro crítico: lado superior
         xc = ox : yc = oy - 2 * nval(Label48.Text) * esc : wc = xc + b * esc : hc = yc
         ' For pos 2 the top edge starts at the larger of 0.5·b and b − 1.5·d; with b = 10 and d =
         ' 2 it starts at 7, not 5.
@@ -75,7 +73,7 @@ Partial Public Class CPmain
         ' at x = ox + (b + 2d)·esc.
         If pos < 3 Then g.DrawArc(Pens.Blue, xc, yc, wc, wc, 270, 90) 'dib. arco1 desde el origen de coordenadas, hacia la derecha 90° (positivo)
 
-        'SEGUNDO CIMIENTO : bastidor2: dibuja el 2º. cimiento del bastidor
+        'Perímetro crítico: lado derecho
         xc += wc : yc = oy : wc = xc : hc = yc + h * esc
         ' Same rule on the vertical axis: with h = 10 and d = 2 the right edge starts 7 units
         ' below oy.
@@ -88,10 +86,10 @@ Partial Public Class CPmain
         xc = ox + (b - 2 * d) * esc : yc = oy + (h - 2 * d) * esc
         'ancho y alto del arco2
         wc = 4 * d * esc + 0.001
-        'dib. arco2 desde el origen del siguiente cimiento
+        'dib. arco2 desde el origen del siguiente lado
         g.DrawArc(Pens.Blue, xc, yc, wc, wc, 0, 90)
 
-        'TERCER CIMIENTO : bastidor3: dibuja el 3er. cimiento del bastidor
+        'Perímetro crítico: lado inferior
         xc = ox + b * esc : yc = oy + (h + 2 * d) * esc
         wc = ox : hc = yc
         ' Same rule again, setting where the bottom edge ends when pos > 1.
@@ -101,7 +99,7 @@ Partial Public Class CPmain
         End If
         g.DrawLine(Pens.Blue, xc, yc, wc, hc) 'DIB IZQUIERDO (Positivo)
 
-        'CUARTO CIMIENTO : bastidor4: dibuja el 4º. cimiento del bastidor
+        'Perímetro crítico: lado izquierdo
         If pos < 2 Then
             xc = ox - 2 * d * esc : yc = oy + (h - 2 * d) * esc
             wc = 4 * d * esc + 0.001
@@ -114,10 +112,10 @@ Partial Public Class CPmain
         End If
         '____________________________________________FIN______________________________________________________
 
-        'LARGUEROS: lar: dibuja el CuadrÓn o viga del cimiento del bastidor
+        'Perímetro exterior
         If pos < 3 Then
             xc = ox : yc = oy - l * esc : wc = ox + b * esc : hc = yc
-            ' With esq = 1 the beam turns a square corner; otherwise the next line runs diagonally
+            ' With esq = 1 the perimeter turns a square corner; otherwise the next line runs diagonally
             ' from (b, −l) to (b + l, 0), cutting the corner off.
             If esq = 1 Then wc = ox + (b + l) * esc
             g.DrawLine(Pens.Cyan, xc, yc, wc, hc) 'DIB. SUPERIOR
@@ -125,7 +123,7 @@ Partial Public Class CPmain
             xc = wc : yc = hc : wc = ox + (b + l) * esc : hc = oy
             g.DrawLine(Pens.Cyan, xc, yc, wc, hc) 'DIB. DERECHO
         End If
-        ' This right side and the bottom beam are drawn for every pos; the top beam needs pos < 3
+        ' This right side and the bottom side are drawn for every pos; the top side needs pos < 3
         ' and the left one pos < 2.
         xc = ox + (b + l) * esc : yc = oy : wc = xc : hc = yc + h * esc
         If esq = 1 Then hc = oy + (h + l) * esc
@@ -149,11 +147,11 @@ Partial Public Class CPmain
         End If
         '____________________________________________FIN______________________________________________________
 
-        'TALUD : talu: dibuja los laterales del Talud 1:p del bloque
+        'Perímetros de armado de punzonamiento
         p1 = New Pen(Color.DarkGray, 1)
         p1.DashStyle = Drawing2D.DashStyle.Dash
         Dim i
-        ' Each pass draws one dashed outline (p + s·i)/100 units outside the frame; with p = 50, s
+        ' Each pass draws one dashed outline (p + s·i)/100 units outside the column; with p = 50, s
         ' = 25 and t = 3 the offsets are 0.5, 0.75 and 1. With t of 0 or less none is drawn.
         For i = 0 To t - 1
             'línea superior 1:p (derecha)
@@ -178,8 +176,7 @@ Partial Public Class CPmain
         p1.Dispose()
         '____________________________________________FIN______________________________________________________
 
-        'INDICA/REGISTRA EL No.: "1, 2,.." DEL ÚLTIMO DIBUJO DEL BASTIDOR REALIZADO
-        'indica que se ha dibujado el cimiento..
+        'Texto de la versión sin registrar
         Using letra As New Font(pl(5).Font.Name, ppl(5, 4) * fesc * 1.6, pl(5).Font.Style)
             e.Graphics.DrawString(f_noreg, letra, Brushes.Black, 0, 0)
         End Using
