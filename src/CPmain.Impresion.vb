@@ -29,7 +29,7 @@ Partial Public Class CPmain
         Dim tx
         Dim frm_a = New Drawing.StringFormat()
 
-        ''' ''' ''   Calculo de Cimbrados
+        '   Punzonamiento EHE-08
 
         If f_t00.SelectedIndex = 0 Then
 
@@ -112,7 +112,7 @@ Partial Public Class CPmain
                     End If
                 Next
             Next
-            '''''''''''''''''' cálculo cubicos
+            '   Punzonamiento EHE-98
         ElseIf f_t00.SelectedIndex = 1 Then
             '''' imprimir área PictureBox principal
             Dim bm = New Bitmap(P2_Dib.Width, P2_Dib.Height)
@@ -147,7 +147,7 @@ Partial Public Class CPmain
                     If p2c(i).Name = Me.ComboBox2.Name Or p2c(i).Name = Me.TextBox11.Name Or p2c(i).Name = Me.TextBox12.Name Then
                         tx = ""
                     End If
-                    ' p2pc is indexed field first, then control, the reverse of the formwork
+                    ' p2pc is indexed field first, then control, the reverse of the EHE-08 tab's
                     ' tables.
                     e.Graphics.DrawString(tx, New Font(p2c(i).Font.Name, p2pc(4, i) * ie * p2ie, p2c(i).Font.Style), Brushes.Black, (i0 + p2pc(0, i)) * ie, (j0 + p2pc(1, i)) * ie, frm_a)
                 End If
@@ -157,14 +157,14 @@ Partial Public Class CPmain
                         '''''''''''' label/ text box/ Button
                         If p2c(i).Contains(p2c(j)) Then
                             Dim ntx
-                            ' Text boxes and combos get the same 4-unit drop as in the formwork
+                            ' Text boxes and combos get the same 4-unit drop as in the EHE-08
                             ' tab.
                             If p2c(j).GetType Is Me.P_tb01.GetType Or p2c(j).GetType Is Me.p2c1.GetType Then    ''' Text Box  y Combo Box
                                 ntx = 4
                             Else
                                 ntx = 0
                             End If
-                            ' Numbers are cut to 8 characters as for the formwork results. Buttons
+                            ' Numbers are cut to 8 characters as for the EHE-08 results. Buttons
                             ' and check boxes then replace or extend this text below.
                             If nval(p2c(j).Text) <> 0 Then
                                 tx = Mid(p2c(j).Text, 1, 8)

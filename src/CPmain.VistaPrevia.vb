@@ -4,25 +4,17 @@ Partial Public Class CPmain
     '
     Public Sub Imp_area_Paint(sender As Object, _
                           e As System.Windows.Forms.PaintEventArgs)
-        'casosx que son en rigor vieja categoría de "etiqueta"
         Dim m, o, q, r
-        'ke es 232/96
         Dim ke = CPimprimir.ieprev * CPimprimir.ieimp
         ' Dividing by ieimp here and multiplying by ke later leaves the margin scaled only by
         ' ieprev. For example, with im_iz = 10, ieimp = 2 and ieprev = 1, o is 5, ke is 2 and (o +
         ' x) * ke = 10 + 2x.
         q = CPimprimir.im_sup / CPimprimir.ieimp
         o = CPimprimir.im_iz / CPimprimir.ieimp
-        'si esto es así,
-        'o, q resultantes no son realmente milímetros
-        'sino píxels
-        'que se corrigen con la escala 232/96
-        'Este es el bloque de inicio para casos paper 36
-        Dim f2pc, g2pc, k2pc As Integer
+        Dim impab, impal, impx As Integer
         Dim ccad
         ' A single default StringFormat serves group captions and the tab 1 top-level text.
         Dim fstr As New StringFormat
-        'Agregado de remito principal:
         If f_t00.SelectedIndex = 0 Then
             ' The snapshot is taken at on-screen pixel size and then stretched by ke when drawn.
             Dim Im As New Bitmap(pp00.Width, pp00.Height)
@@ -30,12 +22,12 @@ Partial Public Class CPmain
                               pp00.Width, pp00.Height))
             ' Int truncates the snapshot position, while the width and height below are rounded
             ' when assigned to an Integer.
-            f2pc = Int((o + ppp(0, 0)) * ke)
-            g2pc = Int((q + ppp(0, 1)) * ke)
-            k2pc = (pp00.Width * ke)
-            Dim k2pc2 As Integer = (pp00.Height * ke)
-            e.Graphics.DrawImage(Im, f2pc, g2pc, _
-                                 k2pc, k2pc2)
+            impab = Int((o + ppp(0, 0)) * ke)
+            impal = Int((q + ppp(0, 1)) * ke)
+            impx = (pp00.Width * ke)
+            Dim impy As Integer = (pp00.Height * ke)
+            e.Graphics.DrawImage(Im, impab, impal, _
+                                 impx, impy)
             Im.Dispose()
             'Etiquetas:
             For m = 0 To 2 'tipo leyenda de labels
@@ -86,7 +78,7 @@ Partial Public Class CPmain
                             New StringFormat)
                     End If
                 Next m
-                For m = 0 To (totpr - 1) 'si radiocontrol pertenece a pg(r)
+                For m = 0 To (totpr - 1) 'si resultado pertenece a pg(r)
                     If pg(r).Contains(pr(m)) Then
                         Dim pr2 As String
                         ' When nval of the text is nonzero, only its first 8 characters are
@@ -171,34 +163,32 @@ Partial Public Class CPmain
             Dim Im As New Bitmap(P2_Dib.Width, P2_Dib.Height)
             P2_Dib.DrawToBitmap(Im, New Rectangle(0, 0, _
                                 P2_Dib.Width, P2_Dib.Height))
-            'ce siguiente bloque primer bloque que hace dibujo
-            'basado en nueva tabla de posición y tamaño:
             For r = 0 To (totp2c - 1)
                 ' The first PictureBox-type entry in p2c, which need not be P2_Dib itself, sets
-                ' where the snapshot goes. If none is found, f2pc and g2pc stay 0 and the image
+                ' where the snapshot goes. If none is found, impab and impal stay 0 and the image
                 ' lands at the page origin.
                 If p2c(r).GetType Is P2_Dib.GetType Then
-                    f2pc = Int((o + p2pc(0, r)) * ke)
-                    g2pc = Int((q + p2pc(1, r)) * ke)
+                    impab = Int((o + p2pc(0, r)) * ke)
+                    impal = Int((q + p2pc(1, r)) * ke)
                     ' Setting the loop variable to totp2c makes Next step past the limit, so only
                     ' the first match is used.
                     r = totp2c
                 End If
             Next r
-            k2pc = (P2_Dib.Width * ke)
-            Dim k2pc2 As Integer = (P2_Dib.Height * ke)
-            e.Graphics.DrawImage(Im, f2pc, g2pc, k2pc, k2pc2)
+            impx = (P2_Dib.Width * ke)
+            Dim impy As Integer = (P2_Dib.Height * ke)
+            e.Graphics.DrawImage(Im, impab, impal, impx, impy)
             Im.Dispose()
             For r = 0 To (totp2c - 1)
                 ' Only controls placed directly on Punz98 are drawn at their own stored position;
                 ' p2c1 and p2c2 get fonts 1.2 times larger.
                 If p2c(r).Parent.Name = Punz98.Name Then
-                    Dim y As Object
+                    Dim p2ie As Object
                     If p2c(r).Name = p2c1.Name _
                         Or p2c(r).Name = p2c2.Name Then
-                        y = 1.2
+                        p2ie = 1.2
                     Else
-                        y = 1
+                        p2ie = 1
                     End If
                     Dim txa As Object = p2c(r).Text
                     ' These three controls print an empty string instead of their text.
@@ -211,7 +201,7 @@ Partial Public Class CPmain
                     txa, _
                     New Font( _
                     p2c(r).Font.Name, _
-                    p2pc(4, r) * ke * y, _
+                    p2pc(4, r) * ke * p2ie, _
                     p2c(r).Font.Style), _
                     Brushes.Black, _
                     (o + p2pc(0, r)) * ke, _
@@ -223,14 +213,13 @@ Partial Public Class CPmain
                 ' ComboBox types are shifted 4 units down, and buttons print nothing.
                 If p2c(r).GetType Is GroupBox1.GetType Then
                     For m = 0 To (totp2c - 1)
-                        'use tabla 3 para agrupa usando Contains
                         If p2c(r).Contains(p2c(m)) Then
-                            Dim y3
+                            Dim ntx
                             If p2c(m).GetType Is P_tb01.GetType _
                                 Or p2c(m).GetType Is p2c1.GetType Then
-                                y3 = 4
+                                ntx = 4
                             Else
-                                y3 = 0
+                                ntx = 0
                             End If
                             Dim txa As Object
                             ' As in the first tab, a nonzero nval result cuts the text to 8
@@ -261,14 +250,13 @@ Partial Public Class CPmain
                                     (o + p2pc(0, m) + _
                                     p2pc(0, r)) * ke, _
                                     (q + p2pc(1, m) + _
-                                    p2pc(1, r) + y3) * ke, _
+                                    p2pc(1, r) + ntx) * ke, _
                                     New StringFormat)
                         End If
                     Next m
                 End If
             Next r
         End If
-        'Este es el bloque final de inicio para casos paper 36
     End Sub
     '
     Private Sub Dom_TextChange(ByVal sender As Object, _
