@@ -15,7 +15,7 @@ Partial Public Class CPmain
     End Sub
 #End Region
 
-#Region "PUENTES-AMARILLO"
+#Region "DOMINIOS"
 
     Private Sub Dom_Dib_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
         Dim g As Graphics = e.Graphics
@@ -23,13 +23,13 @@ Partial Public Class CPmain
 
         Dim Lc, Hc, Dc 'magnitudes dibujo
         Dim bex, bey, bdx, bdy As Single
-        Dim H0, escalax, escalay, tinc
+        Dim H0, escalax, escalay, prof_neutra
         Dim xt As Single
 
-        Dim ritin2
+        Dim prof_2
 
-        Lc = nval(TextBox53.Text) 'manguera suelo
-        Hc = nval(TextBox54.Text) 'Cota amarillo entre rios
+        Lc = nval(TextBox53.Text) 'canto c
+        Hc = nval(TextBox54.Text) 'recubrimiento r
         Dc = nval(ComboBox31.Text)
 
         ' Keeps dh / Lc from dividing by zero.
@@ -63,64 +63,64 @@ Partial Public Class CPmain
         g.DrawLine(Pens.Black, bex, bey, bdx, bdy)
 
         Dim cota = TrackBar1.Value
-        Dim depre, ancrio
+        Dim eps_s, eps_c
 
         bey = 0
         bdy = H0 * escalay
 
         If cota <= 100 Then
-            ancrio = cota - 100
-            depre = -100
+            eps_c = cota - 100
+            eps_s = -100
         ElseIf cota <= 135 Then
-            ancrio = cota - 100
-            depre = -100
+            eps_c = cota - 100
+            eps_s = -100
         ElseIf cota <= 235 Then ' segun norma!
-            ancrio = 35
-            depre = cota - 235
+            eps_c = 35
+            eps_s = cota - 235
         ElseIf cota <= 245 Then 'tramo 235-245
-            ancrio = 35
-            depre = 0
+            eps_c = 35
+            eps_s = 0
             bdy = escalay * (H0 + ((Lc - H0) * (cota - 235)) / 10)
         Else
             ' At cota 280 both ends meet at 20.
-            ancrio = 35 - ((cota - 245) * 15) / 35
-            depre = ((cota - 245) * 20) / 35
+            eps_c = 35 - ((cota - 245) * 15) / 35
+            eps_s = ((cota - 245) * 20) / 35
             bdy = Lc * escalay
         End If
 
-        bex = (ancrio + 100) * escalax
-        bdx = (depre + 100) * escalax
+        bex = (eps_c + 100) * escalax
+        bdx = (eps_s + 100) * escalax
         g.DrawLine(Pens.Black, bex, bey, bdx, bdy)
 
 
-        Label393.Text = ancrio / 10
-        Label393.Location = New Point(Dom_dib.Left + (ancrio + 100) * escalax, Dom_dib.Top - Label393.Height)
+        Label393.Text = eps_c / 10
+        Label393.Location = New Point(Dom_dib.Left + (eps_c + 100) * escalax, Dom_dib.Top - Label393.Height)
 
-        Label392.Text = depre / 10
-        Label392.Location = New Point(Dom_dib.Left + (depre + 100) * escalax, Dom_dib.Top + Dom_dib.Height)
+        Label392.Text = eps_s / 10
+        Label392.Location = New Point(Dom_dib.Left + (eps_s + 100) * escalax, Dom_dib.Top + Dom_dib.Height)
 
         ' A True comparison converts to -1 in VB, so past 235 this adds (Lc - H0) * (cota - 235) /
-        ' 10 to H0. The tiny addend keeps the divisor nonzero when ancrio equals depre.
-        tinc = ancrio * (H0 - (Lc - H0) * (cota - 235) / 10 * (cota > 235)) / ((ancrio - depre) + 0.00000001)
-        Label394.Text = tinc
-        ' Each True condition is -1, so the label drops by tinc * escalay while 0 < tinc <= Lc,
-        ' drops by Lc * escalay above Lc, and stays at the top otherwise.
-        Label394.Location = New Point(Dom_dib.Left + Dom_dib.Width, Dom_dib.Top - Label394.Height - (tinc * escalay * ((tinc > 0) And (tinc <= Lc))) - (Lc * escalay * (tinc > Lc)))
+        ' 10 to H0. The tiny addend keeps the divisor nonzero when eps_c equals eps_s.
+        prof_neutra = eps_c * (H0 - (Lc - H0) * (cota - 235) / 10 * (cota > 235)) / ((eps_c - eps_s) + 0.00000001)
+        Label394.Text = prof_neutra
+        ' Each True condition is -1, so the label drops by prof_neutra * escalay while 0 <
+        ' prof_neutra <= Lc, drops by Lc * escalay above Lc, and stays at the top otherwise.
+        Label394.Location = New Point(Dom_dib.Left + Dom_dib.Width, Dom_dib.Top - Label394.Height - (prof_neutra * escalay * ((prof_neutra > 0) And (prof_neutra <= Lc))) - (Lc * escalay * (prof_neutra > Lc)))
 
-        '////////amarillo(dibujo)
+        '////////deformación del 2 por mil(dibujo)
         xt = Lc * escalay 'inicio linea
         g.DrawLine(Pens.Beige, 120 * escalax, 0, 120 * escalax, xt)
 
-        'PARAMETROS AMARILLO X
-        If ancrio > 0 Then
-            ritin2 = (ancrio - 20) * (H0 + -(cota > 235) * (Lc - H0) * (cota - 235) / 10) / ((ancrio - depre) + 0.00000001)
+        'PROFUNDIDAD CON DEFORMACIÓN DEL 2 POR MIL
+        If eps_c > 0 Then
+            prof_2 = (eps_c - 20) * (H0 + -(cota > 235) * (Lc - H0) * (cota - 235) / 10) / ((eps_c - eps_s) + 0.00000001)
 
-            If ritin2 > 100 Then ritin2 = 100
-            Label395.Text = ritin2
+            If prof_2 > 100 Then prof_2 = 100
+            Label395.Text = prof_2
 
 
-            'puente amarillo(dibujo)
-            bey = ritin2 * escalay
+            'tramo rectangular del diagrama(dibujo)
+            bey = prof_2 * escalay
             g.DrawLine(Pens.SeaGreen, 100 * escalax, bey, 135 * escalax, bey)
             g.DrawLine(Pens.SeaGreen, 120 * escalax, 0, 120 * escalax, bey)
 
@@ -129,10 +129,10 @@ Partial Public Class CPmain
             ' parabola
             '//////////////////////
             bex = 80 * escalax
-            bey = (2 * ritin2 - tinc) * escalay
+            bey = (2 * prof_2 - prof_neutra) * escalay
 
             bdx = 40 * escalax
-            bdy = 2 * (tinc - ritin2) * escalay
+            bdy = 2 * (prof_neutra - prof_2) * escalay
 
             cota = 90 'altura max.
 
@@ -140,21 +140,21 @@ Partial Public Class CPmain
             Dim a, x
 
             bex = 20
-            bey = ritin2
+            bey = prof_2
 
-            ' Chosen so 20 - a * d^2 reaches 0 at d = tinc - ritin2. It is computed before tinc is
-            ' clamped.
-            a = 20 / (tinc - ritin2) ^ 2
+            ' Chosen so 20 - a * d^2 reaches 0 at d = prof_neutra - prof_2. It is computed before
+            ' prof_neutra is clamped.
+            a = 20 / (prof_neutra - prof_2) ^ 2
 
             'en la distancia en x que se pueda, un arco de parabola
-            If tinc - ritin2 > 1 Then tinc = ritin2 + 1 'solo si la diferencia es mayor que 1
+            If prof_neutra - prof_2 > 1 Then prof_neutra = prof_2 + 1 'solo si la diferencia es mayor que 1
 
-            For x = 0 To (tinc - ritin2) Step 0.001
+            For x = 0 To (prof_neutra - prof_2) Step 0.001
                 bdx = (20 - a * (x ^ 2))
-                bdy = ritin2 + x
+                bdy = prof_2 + x
 
                 ' bex and bey hold the previous point in drawing units. They are scaled here and
-                ' reset after drawing, and the first point is (20, ritin2).
+                ' reset after drawing, and the first point is (20, prof_2).
                 bex = (bex + 100) * escalax
                 bey = bey * escalay
 
@@ -164,7 +164,7 @@ Partial Public Class CPmain
                 g.DrawLine(Pens.SeaGreen, bex, bey, bdx, bdy)
 
                 bex = 20 - (x ^ 2) * a
-                bey = ritin2 + x
+                bey = prof_2 + x
 
             Next
 
