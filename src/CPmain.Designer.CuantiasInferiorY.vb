@@ -1,7 +1,7 @@
 Partial Public Class CPmain
 	Inherits System.Windows.Forms.Form
 
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart7()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentCuantiasInferiorY()
         '
         'Label345
         '

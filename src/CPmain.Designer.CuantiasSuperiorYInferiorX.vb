@@ -5,7 +5,7 @@ Partial Class CPmain
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeComponentCuantiasSuperiorYInferiorX()
         Me.GroupBox10.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox10.Location = New System.Drawing.Point(335, 195)
         Me.GroupBox10.Name = "GroupBox10"

@@ -5,7 +5,7 @@ Partial Class CPmain
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart9()
+    Private Sub InitializeComponentDominios()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CPmain))
         Me.Label229.Location = New System.Drawing.Point(242, 135)
         Me.Label229.Name = "Label229"

@@ -5,7 +5,7 @@ Partial Class CPmain
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart10()
+    Private Sub InitializeComponentFormulario()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CPmain))
         Me.Button10.Size = New System.Drawing.Size(47, 20)
         Me.Button10.TabIndex = 25

@@ -5,7 +5,7 @@ Partial Class CPmain
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentPunz08Calculos()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CPmain))
         Me.pl83.TabIndex = 151
         Me.pl83.Tag = ""

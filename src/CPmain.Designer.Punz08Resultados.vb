@@ -8,7 +8,7 @@ Partial Public Class CPmain
 
 #Region " Código generado por el Diseñador de Windows Forms "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPunz08Resultados()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CPmain))
         '
         'pl45

@@ -5,7 +5,7 @@ Partial Class CPmain
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentPunz98Armado()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CPmain))
         Me.pl19.Name = "pl19"
         Me.pl19.Size = New System.Drawing.Size(40, 12)

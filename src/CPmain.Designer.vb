@@ -6,19 +6,19 @@ Partial Class CPmain
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.InitializeComponentPart1()
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
-        Me.InitializeComponentPart9()
-        Me.InitializeComponentPart10()
+        Me.InitializeComponentCreaControles()
+        Me.InitializeComponentPunz08Resultados()
+        Me.InitializeComponentPunz08Calculos()
+        Me.InitializeComponentPunz98Armado()
+        Me.InitializeComponentPunz98Resultados()
+        Me.InitializeComponentPunz98Datos()
+        Me.InitializeComponentCuantiasInferiorY()
+        Me.InitializeComponentCuantiasSuperiorYInferiorX()
+        Me.InitializeComponentDominios()
+        Me.InitializeComponentFormulario()
     End Sub
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart1()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentCreaControles()
         Me.components = New System.ComponentModel.Container
         Me.f_t00 = New System.Windows.Forms.TabControl
         Me.Punz08 = New System.Windows.Forms.TabPage
