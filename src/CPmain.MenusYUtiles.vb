@@ -12,10 +12,10 @@ Partial Public Class CPmain
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Dominios As System.Windows.Forms.TabPage
 
-    Private Sub P_Dib_MouseDown(ByVal sender As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles P2_Dib.MouseDown
+    Private Sub P2_Dib_MouseDown(ByVal sender As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles P2_Dib.MouseDown
         tox = m.X : toy = m.Y
     End Sub
-    Private Sub P_Dib_MouseMove(ByVal sender As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles P2_Dib.MouseMove
+    Private Sub P2_Dib_MouseMove(ByVal sender As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles P2_Dib.MouseMove
         If m.Button = MouseButtons.Left Then
             ' tox is reset after every move, so each event adds only the last step. With ox = 10,
             ' a press at X = 50 and a move to 53 gives 13.
