@@ -95,7 +95,7 @@ Partial Public Class CPmain
         ' In VB, True converts to -1, so -px13 * (px15 <> 0) adds px13 only when px15 is non-zero.
         ' The sum is divided by 100 to give metres. 200 * d / 100 is 2d.
         pr21.Text = (((-(nval(px13.Text))) * (nval(px15.Text) <> 0)) + ((tlim - 1) * nval(px12.Text)) + (200 * nval(pr09.Text))) / 100
-        Dim razon, factor_l, espacio As Object : factor_l = "" : razon = ""
+        Dim razon, factor_l, espacio As Object
         ' Unchecked uses √2 times l in the outer perimeter, and checked uses 2. espacio only pads
         ' the label.
         If Me.ph02.Checked = False Then
@@ -213,7 +213,7 @@ Partial Public Class CPmain
                     ' u0 is the smaller of 1.5d and b plus the smaller of 1.5d and h. The label
                     ' pieces follow the same choice, and the extra padding keeps the label
                     ' aligned.
-                    Dim uo, uoa As Object : uo = "" : uoa = ""
+                    Dim uo, uoa As Object
                     If (1.5 * nval(pr09.Text)) < nval(px05.Text) Then
                         uo = "        u0 = 1,5 * d + "
                         uoa = 1.5 * nval(pr09.Text)
@@ -221,7 +221,7 @@ Partial Public Class CPmain
                         uo = "                   u0 = b + "
                         uoa = nval(px05.Text)
                     End If
-                    Dim ua, ub As Object : ua = "" : ub = ""
+                    Dim ua, ub As Object
                     If 1.5 * nval(pr09.Text) < nval(px06.Text) Then
                         ua = "1,5 * d ="
                         ub = (1.5 * nval(pr09.Text))
@@ -285,7 +285,7 @@ Partial Public Class CPmain
         ' The result is compared with 12 N/mm² below, so it is taken as N/mm².
         pr16.Text = nval(px09.Text) / (nval(pr14.Text) * nval(px02.Text) * 1000)
         pr17.Text = nval(px10.Text) / (nval(pr15.Text) * nval(px02.Text) * 1000)
-        Dim sigma_cd, sigma_cd_texto As Object : sigma_cd = "" : sigma_cd_texto = ""
+        Dim sigma_cd, sigma_cd_texto As Object
         sigma_cd = ((nval(pr16.Text) + nval(pr17.Text)) / 2)
         sigma_cd_texto = "σ'cd = (σ'cdx + σ'cdy) / 2 ="
         ' Both caps apply in order, and the label shows the last one that bit. With fcd = 20 the
@@ -350,7 +350,7 @@ Partial Public Class CPmain
 
         pr27.Text = (nval(px18.Text)) / (nval(pr25.Text) * nval(px02.Text) * 1000)
         pr28.Text = (nval(px19.Text)) / (nval(pr26.Text) * nval(px02.Text) * 1000)
-        Dim sigma_cde, sigma_cde_texto As Object : sigma_cde = "" : sigma_cde_texto = ""
+        Dim sigma_cde, sigma_cde_texto As Object
         sigma_cde = (nval(pr27.Text) + nval(pr28.Text)) / 2
         sigma_cde_texto = "σ'cde = (σ'cdxe + σ'cdye) /2 ="
         If sigma_cde > (0.3 * nval(pr05.Text)) Then
