@@ -375,9 +375,7 @@ Partial Public Class CPmain
                     a_reg(n) = p2c(o).Text
                     n = n + 1
                 ElseIf p2c(o).GetType Is CheckBox2.GetType Then
-                    Dim chk As CheckBox
-                    chk = CType(p2c(o), CheckBox)
-                    a_reg(n) = -Val(chk.Checked * 1)
+                    a_reg(n) = -Val(CType(p2c(o), CheckBox).Checked * 1)
                     n = n + 1
                 End If
             Next o

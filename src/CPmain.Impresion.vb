@@ -176,8 +176,7 @@ Partial Public Class CPmain
                                 tx = ""
                             End If
                             If p2c(j).GetType Is Me.CheckBox2.GetType Then
-                                Dim chck As CheckBox = CType(p2c(j), CheckBox)
-                                If chck.Checked = True Then
+                                If CType(p2c(j), CheckBox).Checked = True Then
                                     tx = tx + " Si"
                                 Else
                                     tx = tx + " No"

@@ -31,10 +31,9 @@ Partial Public Class CPmain
                     p2c(i).Text = a_reg(ii)
                     ii = ii + 1
                 ElseIf p2c(i).GetType Is CheckBox2.GetType Then
-                    Dim pch As CheckBox = CType(p2c(i), CheckBox)
                     ' The field is converted to Boolean directly here, so a text that is neither
                     ' Boolean nor numeric raises an error.
-                    pch.Checked = a_reg(ii)
+                    CType(p2c(i), CheckBox).Checked = a_reg(ii)
                     ii = ii + 1
                 End If
             Next i

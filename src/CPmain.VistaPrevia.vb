@@ -233,8 +233,7 @@ Partial Public Class CPmain
                                 txa = "" 'caso de control sin texto
                             End If
                             If p2c(m).GetType Is CheckBox2.GetType Then
-                                Dim cbo As CheckBox = CType(p2c(m), CheckBox)
-                                If cbo.Checked = True Then
+                                If CType(p2c(m), CheckBox).Checked = True Then
                                     txa = txa + " Si"
                                 Else
                                     txa = txa + " No"
